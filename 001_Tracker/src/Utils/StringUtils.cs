@@ -1,0 +1,10 @@
+namespace Tracker.Utils
+{
+    /// <summary>
+    /// Has no members.
+    /// </summary>
+    public class StringUtils
+    {
+
+    }
+}

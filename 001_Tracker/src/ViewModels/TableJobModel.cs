@@ -1,0 +1,28 @@
+namespace Tracker.ViewModels
+{
+    /// <summary>
+    /// Row for a job table; Article takes the task number string.
+    /// </summary>
+    public class TableJobModel
+    {
+        public int TaskID { get; set; }
+        public string Article { get; set; }
+        public string Name { get; set; }
+        public string Description { get; set; }
+        public DateTime DateEnd { get; set; }
+        public double Progress { get; set; }
+
+        /// <summary>
+        /// Strings are taken as passed and may be null.
+        /// </summary>
+        public TableJobModel(int _taskID, string _taskNum, string _name, string _desc, DateTime _endDate, double _progress ) 
+        {
+            TaskID = _taskID;
+            Article = _taskNum;
+            Name = _name;
+            Description = _desc;
+            DateEnd = _endDate;
+            Progress = _progress;
+        }
+    }
+}

@@ -1,0 +1,77 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using Tracker.Data.DataTransfer;
+
+namespace Tracker.Views
+{
+    public interface ITrackerView
+    {
+        #region properties
+        Task CurrentTask { get; }
+
+        int FilterStatus { get; set; }
+        List<StatusDomain> FilterStatusSource { get; set; }
+        string FilterTime { get; set; }
+        List<string> FilterTimeSource { get; set; }
+
+        /// <summary>
+        /// Write-only, so the presenter can replace this list but never read it back; items are
+        /// typed object.
+        /// </summary>
+        BindingList<object> TaskInputView { set; }
+        BindingList<Log> LogInputView { set; }
+        string InputSearchWord { get; set; }
+        void ShowMessage(string message);
+
+        string FilePath { get; set; }
+        /// <summary>
+        /// Each search has its own Start and End pair; nothing here requires Start to be before
+        /// End.
+        /// </summary>
+        DateTime DetailCreateTimeEnd { get; set; }
+        DateTime DetailCreateTimeStart { get; set; }
+        DateTime DetailUpdateTimeEnd { get; set; }
+        DateTime DetailUpdateTimeStart { get; set; }
+        string DetailSearchWord { get; set; }
+        List<object> DetailsearchView { get; set; }
+
+        DateTime SummaryCreateTimeEnd { get; set; }
+        DateTime SummaryCreateTimeStart { get; set; }
+        DateTime SummaryUpdateTimeEnd { get; set; }
+        DateTime SummaryUpdateTimeStart { get; set; }
+        List<object> TaskSearchView { get; set; }
+
+        /// <summary>
+        /// Kept apart from the Summary bounds, so the report and the summary search use independent
+        /// ranges.
+        /// </summary>
+        DateTime SummaryReportCreateTimeEnd { get; set; }
+        DateTime SummaryReportCreateTimeStart { get; set; }
+        DateTime SummaryReportUpdateTimeEnd { get; set; }
+        DateTime SummaryReportUpdateTimeStart { get; set; }
+        List<ReportDataSummary> ReportSource { get; set; }
+        string ReportPath { get; set; }
+        #endregion
+
+
+        // workspace event
+        event EventHandler ShowOptionForm;
+
+        // normal command events
+        event EventHandler<Task> InitializeLogView;
+        event EventHandler InitializeReport;
+        /// <summary>
+        /// Item commands pass the Task or Log they act on; the Initialize events carry no data.
+        /// </summary>
+        event EventHandler<Log> DeleteLog;
+        event EventHandler<Task> DeleteTask;
+        event EventHandler<Log> UpdateLog;
+        event EventHandler<Task> UpdateTask;
+        event EventHandler InitializeTaskView;
+        event EventHandler InitializeSummarySearchView;
+        event EventHandler InitializeDetailSearchView;
+
+        event EventHandler<string> FilesLinkClicked;
+    }
+}

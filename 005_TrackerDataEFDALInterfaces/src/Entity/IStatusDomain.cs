@@ -1,0 +1,43 @@
+namespace Tracker.Data.EFDAL.Interfaces.Entity
+{
+	[System.CodeDom.Compiler.GeneratedCode("nHydrateModelGenerator", "5.1.2")]
+	public interface IStatusDomain
+	{
+		//PK
+		[System.ComponentModel.Browsable(true)]
+		[System.ComponentModel.DisplayName("ID")]
+		[System.ComponentModel.ReadOnly(true)]
+		[System.ComponentModel.DataAnnotations.Key]
+		System.Int32 ID { get; set; }
+		//Attribute
+		[System.ComponentModel.Browsable(true)]
+		[System.ComponentModel.DisplayName("Status")]
+		System.String Status { get; set; }
+
+		#region Base Properties 
+		[System.ComponentModel.Browsable(false)]
+		System.String CreatedBy { get; }
+		[System.ComponentModel.Browsable(false)]
+		System.Nullable<System.DateTime> CreatedDate { get; }
+		[System.ComponentModel.Browsable(false)]
+		System.String ModifiedBy { get; }
+		[System.ComponentModel.Browsable(false)]
+		System.Nullable<System.DateTime> ModifiedDate { get; }
+		#endregion
+	
+		#region Navigation Properties
+		[System.Xml.Serialization.XmlIgnore]
+		[System.Xml.Serialization.SoapIgnore]
+		[System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Status_log_Log_StatusDomain", "Status_logLogList")]
+		[System.Runtime.Serialization.DataMemberAttribute()]
+		System.Collections.Generic.ICollection<Tracker.Data.EFDAL.Interfaces.Entity.ILog> Status_logLogList { get; }
+	
+		[System.Xml.Serialization.XmlIgnore]
+		[System.Xml.Serialization.SoapIgnore]
+		[System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Status_task_Task_StatusDomain", "Status_taskTaskList")]
+		[System.Runtime.Serialization.DataMemberAttribute()]
+		System.Collections.Generic.ICollection<Tracker.Data.EFDAL.Interfaces.Entity.ITask> Status_taskTaskList { get; }
+	
+		#endregion
+	}
+}
