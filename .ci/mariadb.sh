@@ -1,6 +1,6 @@
 #!/bin/bash
 # Starts a local MariaDB on loopback (127.0.0.1:3306) and makes the databases "tracker" and
-# "tracker_test" with the user tracker/tracker. Run as root; safe to run again.
+# "tracker_test" (tests) and "tracker_install" (the installer's test) with the user tracker/tracker. Run as root; safe to run again.
 set -e
 if ! mariadb-admin ping >/dev/null 2>&1; then
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
@@ -15,5 +15,7 @@ CREATE DATABASE IF NOT EXISTS tracker_test;
 CREATE USER IF NOT EXISTS 'tracker'@'127.0.0.1' IDENTIFIED VIA mysql_native_password USING PASSWORD('tracker');
 GRANT ALL PRIVILEGES ON tracker.* TO 'tracker'@'127.0.0.1';
 GRANT ALL PRIVILEGES ON tracker_test.* TO 'tracker'@'127.0.0.1';
+CREATE DATABASE IF NOT EXISTS tracker_install;
+GRANT ALL PRIVILEGES ON tracker_install.* TO 'tracker'@'127.0.0.1';
 FLUSH PRIVILEGES;
 SQL

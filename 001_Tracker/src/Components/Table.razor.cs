@@ -71,7 +71,7 @@ namespace Tracker.Components
             builder.AddAttribute(8, "ChildContent", (RenderFragment)(stackBuilder =>
             {
                 stackBuilder.OpenComponent<FilterTag>(9);
-                stackBuilder.AddComponentParameter(10, "TagFilterCallback", EventCallback.Factory.Create<MudChip>(this, FilterTagCalcback));
+                stackBuilder.AddComponentParameter(10, "TagFilterCallback", EventCallback.Factory.Create<string?>(this, FilterTagCalcback));
                 stackBuilder.CloseComponent();
 
                 stackBuilder.OpenElement(11, "div");
@@ -161,13 +161,12 @@ namespace Tracker.Components
             }
         }
 
-        private void FilterTagCalcback(MudChip selested)
+        private void FilterTagCalcback(string? selested)
         {
             if (selested is not null)
             {
-                // The chip's Tag holds "0", "1" or "2". A chip with no Tag gives an empty string,
-                // and then no table is shown and nothing is filled.
-                filterTag = selested.Tag?.ToString() ?? "";
+                // The chip's Value is "0", "1" or "2".
+                filterTag = selested;
             }
             else
             {
@@ -467,10 +466,9 @@ namespace Tracker.Components
         }
 
         /// <summary>
-        /// async void, because it is bound as a click handler. An exception after the await is not
-        /// returned to the caller.
+        /// Returns a Task, so the click handler's caller renders the reloaded table once it ends.
         /// </summary>
-        private async void AddDatabaseItem()
+        private async Task AddDatabaseItem()
         {
             DialogOptions dialogOptions = new() { CloseButton = true, MaxWidth = MaxWidth.ExtraExtraLarge, FullWidth = true };
             // Waits until the dialog closes; the result is not inspected, so the table is

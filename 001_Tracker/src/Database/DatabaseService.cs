@@ -10,14 +10,19 @@ namespace Tracker.Database
     {
         private DatabaseService() { }
 
-        public AspectsService aspects = new AspectsService("https://api.taskboard.example/");
-        public SubAspectsService subAspects = new SubAspectsService("https://api.taskboard.example/");
-        public TacticalTaskService tacticalTask = new TacticalTaskService("https://api.taskboard.example/");
-        public NodalTaskService nodalTask = new NodalTaskService("https://api.taskboard.example/");
-        public JobTaskService jobTask = new JobTaskService("https://api.taskboard.example/");
-        public TaskTypeService taskType = new TaskTypeService("https://api.taskboard.example/");
-        public JobCommentsService jobComments = new JobCommentsService("https://api.taskboard.example/");
-        public EmployeesService employees = new EmployeesService("https://api.taskboard.example/");
+        /// <summary>
+        /// Address of the task-board API; set it before Source is first read.
+        /// </summary>
+        public static string ApiAddress { get; set; } = "https://api.taskboard.example/";
+
+        public AspectsService aspects = new AspectsService(ApiAddress);
+        public SubAspectsService subAspects = new SubAspectsService(ApiAddress);
+        public TacticalTaskService tacticalTask = new TacticalTaskService(ApiAddress);
+        public NodalTaskService nodalTask = new NodalTaskService(ApiAddress);
+        public JobTaskService jobTask = new JobTaskService(ApiAddress);
+        public TaskTypeService taskType = new TaskTypeService(ApiAddress);
+        public JobCommentsService jobComments = new JobCommentsService(ApiAddress);
+        public EmployeesService employees = new EmployeesService(ApiAddress);
         public static DatabaseService Source => lazy.Value;
         /// <summary>
         /// Lazy creates the instance on first access, thread-safe by default.

@@ -18,13 +18,15 @@ namespace Tracker.Layout
 
         protected override void BuildRenderTree(RenderTreeBuilder builder)
         {
-            // Theme, dialog and snackbar providers must be rendered once in the frame so MudBlazor
+            // Theme, dialog, snackbar and popover providers must be rendered once in the frame so MudBlazor
             // components in any page can use them.
             builder.OpenComponent<MudThemeProvider>(0);
             builder.CloseComponent();
             builder.OpenComponent<MudDialogProvider>(1);
             builder.CloseComponent();
             builder.OpenComponent<MudSnackbarProvider>(2);
+            builder.CloseComponent();
+            builder.OpenComponent<MudPopoverProvider>(31);
             builder.CloseComponent();
 
             builder.OpenComponent<MudLayout>(3);

@@ -304,7 +304,7 @@ namespace Tracker.Components.Dialog
                     button.AddComponentParameter(1, "Class", "ms-n1");
                     button.AddComponentParameter(2, "Size", Size.Small);
                     button.AddComponentParameter(3, "Indeterminate", true);
-                    button.AddComponentParameter(4, "Style", "color:" + Colors.Grey.Lighten5 + ";");
+                    button.AddComponentParameter(4, "Style", "color:" + Colors.Gray.Lighten5 + ";");
                     button.CloseComponent();
 
                     button.OpenComponent<MudText>(5);

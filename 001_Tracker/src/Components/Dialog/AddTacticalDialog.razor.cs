@@ -208,7 +208,7 @@ public class AddTacticalDialog : ComponentBase
                         button.AddComponentParameter(110, "Class", "ms-n1");
                         button.AddComponentParameter(111, "Size", Size.Small);
                         button.AddComponentParameter(112, "Indeterminate", true);
-                        button.AddComponentParameter(113, "Style", "color:" + Colors.Grey.Lighten5 + ";");
+                        button.AddComponentParameter(113, "Style", "color:" + Colors.Gray.Lighten5 + ";");
                         button.CloseComponent();
                         button.OpenComponent<MudText>(115);
                         button.AddComponentParameter(116, "Class", "ms-2");

@@ -60,7 +60,7 @@ namespace Tracker.Components.Dialog
 						aspect = nodal.Aspect;
 						subAspect = nodal.SubAspect;
 						tactical = nodal.TacticalTask;
-						code = nodal.Code;
+						code = nodal.ID;
 					}
 				}
 			}
@@ -69,7 +69,7 @@ namespace Tracker.Components.Dialog
 				foreach (var job in database.jobTask.data)
 				{
 					// A job belongs to the nodal task when aspect, sub-aspect, tactical task and
-					// the nodal Code all match; ID is not compared.
+					// the nodal task's ID (AddJobDialog stores it in NodalTask) all match.
 					if (job.Aspect == aspect && job.SubAspect == subAspect && job.TacticalTask == tactical && job.NodalTask == code)
 					{
 						countJobTask++;

@@ -9,7 +9,7 @@ namespace Tracker.Components.Dialog
 {
     /// <summary>
     /// Confirmation dialog for deleting a tactical goal; deletion is offered only when no nodal
-    /// task references the goal by aspect, subaspect and code.
+    /// task references the goal by aspect, subaspect and ID.
     /// </summary>
     public class DeleteTacticalDialog : ComponentBase
     {
@@ -93,7 +93,7 @@ namespace Tracker.Components.Dialog
                         text.AddAttribute(35, "Class", "ms-n1");
                         text.AddAttribute(36, "Size", Size.Small);
                         text.AddAttribute(37, "Indeterminate", true);
-                        text.AddAttribute(38, "Style", $"color:{Colors.Grey.Darken4};");
+                        text.AddAttribute(38, "Style", $"color:{Colors.Gray.Darken4};");
                         text.CloseComponent();
                         text.OpenComponent<MudText>(40);
                         text.AddAttribute(41, "Class", "ms-2");
@@ -137,8 +137,8 @@ namespace Tracker.Components.Dialog
         }
         void Cancel() => MudDialog.Cancel();
         /// <summary>
-        /// Looks up the goal's aspect, subaspect and code by ID, then counts nodal tasks pointing
-        /// at that triple.
+        /// Looks up the goal's aspect and subaspect by ID, then counts nodal tasks pointing at
+        /// them and at the goal's ID.
         /// </summary>
         protected override void OnInitialized()
         {
@@ -154,7 +154,7 @@ namespace Tracker.Components.Dialog
                     {
                         _aspectID = itm.Aspect;
                         _subaspectID = itm.SubAspect;
-                        _tacktCode = itm.Code;
+                        _tacktCode = itm.ID;
                     }
                 }
             }
@@ -163,8 +163,8 @@ namespace Tracker.Components.Dialog
             {
                 foreach (var itm in database.nodalTask.data)
                 {
-                    // Nodal tasks reference a goal by its Code inside an aspect/subaspect pair,
-                    // not by its ID.
+                    // Nodal tasks reference a goal by its ID (AddNodalDialog stores it in
+                    // TacticalTask).
                     if (itm.Aspect == _aspectID && itm.SubAspect == _subaspectID && itm.TacticalTask == _tacktCode)
                     {
                         countNodaltask++;
