@@ -2,7 +2,8 @@ using System;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Data;
-using System.Data.Objects;
+using System.Data.Entity;
+using System.Data.Entity.Core.Objects;
 using System.Data.SqlClient;
 using System.Text.RegularExpressions;
 using Tracker.Data.EFDAL.Entity;
@@ -101,7 +102,7 @@ namespace Tracker.Data.EFDAL
 		/// <summary>
 		/// Initializes a new instance of the <see cref="DataEntities" /> class.
 		/// </summary>
-		public DataEntities(System.Data.EntityClient.EntityConnection connection) : base(connection, "DataEntities")
+		public DataEntities(System.Data.Entity.Core.EntityClient.EntityConnection connection) : base(connection, "DataEntities")
 		{
 			this.CurrentPlatform = Util.GetDefinedPlatform();
 			this.OnContextCreated();

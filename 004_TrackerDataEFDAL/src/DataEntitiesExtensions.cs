@@ -12,7 +12,7 @@ namespace Tracker.Data.EFDAL
     [System.CodeDom.Compiler.GeneratedCodeAttribute("nHydrateModelGenerator", "5.1.2")]
     public static class DataEntitiesExtensions
     {
-		public static System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Log> Include(this System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<LogInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
+		public static System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Log> Include(this System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<LogInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
 		{
 			var parsed = new List<string>(query.Body.ToString().Split('.'));
 			parsed.RemoveAt(0);
@@ -26,7 +26,7 @@ namespace Tracker.Data.EFDAL
 			}
 			return item;
 		}
-		public static System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectAttribute> Include(this System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<ObjectAttributeInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
+		public static System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectAttribute> Include(this System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<ObjectAttributeInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
 		{
 			var parsed = new List<string>(query.Body.ToString().Split('.'));
 			parsed.RemoveAt(0);
@@ -40,7 +40,7 @@ namespace Tracker.Data.EFDAL
 			}
 			return item;
 		}
-		public static System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectData> Include(this System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<ObjectDataInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
+		public static System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectData> Include(this System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<ObjectDataInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
 		{
 			var parsed = new List<string>(query.Body.ToString().Split('.'));
 			parsed.RemoveAt(0);
@@ -54,7 +54,7 @@ namespace Tracker.Data.EFDAL
 			}
 			return item;
 		}
-		public static System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.StatusDomain> Include(this System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<StatusDomainInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
+		public static System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.StatusDomain> Include(this System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<StatusDomainInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
 		{
 			var parsed = new List<string>(query.Body.ToString().Split('.'));
 			parsed.RemoveAt(0);
@@ -68,7 +68,7 @@ namespace Tracker.Data.EFDAL
 			}
 			return item;
 		}
-		public static System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Task> Include(this System.Data.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<TaskInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
+		public static System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Task> Include(this System.Data.Entity.Core.Objects.ObjectQuery<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<TaskInclude, nHydrate.EFCore.DataAccess.IContextInclude>> query)
 		{
 			var parsed = new List<string>(query.Body.ToString().Split('.'));
 			parsed.RemoveAt(0);
@@ -550,7 +550,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, true, paging);
         }
@@ -559,7 +559,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(where, orderBy, true, paging);
         }
@@ -568,7 +568,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, orderAscending, paging);
         }
@@ -577,7 +577,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Log, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -602,7 +602,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.Log.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Log> GetPagedResults(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Log> item, Expression<Func<Tracker.Data.EFDAL.Entity.Log, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.Log.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -704,7 +704,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, true, paging);
         }
@@ -713,7 +713,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(where, orderBy, true, paging);
         }
@@ -722,7 +722,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, orderAscending, paging);
         }
@@ -731,7 +731,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -756,7 +756,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectAttribute> GetPagedResults(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectAttribute> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectAttribute, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -837,7 +837,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, true, paging);
         }
@@ -846,7 +846,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(where, orderBy, true, paging);
         }
@@ -855,7 +855,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, orderAscending, paging);
         }
@@ -864,7 +864,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -889,7 +889,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.ObjectData> GetPagedResults(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.ObjectData> item, Expression<Func<Tracker.Data.EFDAL.Entity.ObjectData, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -970,7 +970,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, true, paging);
         }
@@ -979,7 +979,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(where, orderBy, true, paging);
         }
@@ -988,7 +988,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, orderAscending, paging);
         }
@@ -997,7 +997,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -1022,7 +1022,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.StatusDomain> GetPagedResults(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.StatusDomain> item, Expression<Func<Tracker.Data.EFDAL.Entity.StatusDomain, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -1089,7 +1089,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, true, paging);
         }
@@ -1098,7 +1098,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(where, orderBy, true, paging);
         }
@@ -1107,7 +1107,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             return item.GetPagedResults(x => true, orderBy, orderAscending, paging);
         }
@@ -1116,7 +1116,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults<TKey>(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, bool>> where, Expression<Func<Tracker.Data.EFDAL.Entity.Task, TKey>> orderBy, bool orderAscending, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -1141,7 +1141,7 @@ namespace Tracker.Data.EFDAL
         /// This helper method is tuned for multi-paging. If you need additional functionality
         /// use derivatives of this method as examples
         /// </summary>
-        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults(this System.Data.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.Task.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
+        public static IEnumerable<Tracker.Data.EFDAL.Entity.Task> GetPagedResults(this System.Data.Entity.Core.Objects.ObjectSet<Tracker.Data.EFDAL.Entity.Task> item, Expression<Func<Tracker.Data.EFDAL.Entity.Task, bool>> where, IEnumerable<nHydrate.EFCore.DataAccess.OrderedWrapper<Tracker.Data.EFDAL.Entity.Task.FieldNameConstants>> orderByList, nHydrate.EFCore.DataAccess.Paging paging)
         {
             int page = paging.PageIndex;
             int pagesize = paging.RecordsperPage;
@@ -1228,7 +1228,7 @@ namespace Tracker.Data.EFDAL
         }
 
         //This sets all entities to delete from a list
-        public static void Purge<T>(this System.Data.Objects.DataClasses.EntityCollection<T> list, DataEntities context)
+        public static void Purge<T>(this System.Data.Entity.Core.Objects.DataClasses.EntityCollection<T> list, DataEntities context)
             where T : nHydrate.EFCore.DataAccess.NHEntityObject
         {
             foreach (var item in list)

@@ -3,11 +3,11 @@ namespace Tracker.Data.EFDAL.Interfaces
 	[System.CodeDom.Compiler.GeneratedCode("nHydrateModelGenerator", "5.1.2")]
 	public interface IDataEntities : System.IDisposable
 	{
-		System.Data.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.ILog> Log { get; }
-		System.Data.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.IObjectAttribute> ObjectAttribute { get; }
-		System.Data.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.IObjectData> ObjectData { get; }
-		System.Data.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.IStatusDomain> StatusDomain { get; }
-		System.Data.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.ITask> Task { get; }
+		System.Data.Entity.Core.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.ILog> Log { get; }
+		System.Data.Entity.Core.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.IObjectAttribute> ObjectAttribute { get; }
+		System.Data.Entity.Core.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.IObjectData> ObjectData { get; }
+		System.Data.Entity.Core.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.IStatusDomain> StatusDomain { get; }
+		System.Data.Entity.Core.Objects.IObjectSet<Tracker.Data.EFDAL.Interfaces.Entity.ITask> Task { get; }
 		void AddItem(Tracker.Data.EFDAL.Interfaces.Entity.ILog entity);
 		void AddItem(Tracker.Data.EFDAL.Interfaces.Entity.IObjectAttribute entity);
 		void AddItem(Tracker.Data.EFDAL.Interfaces.Entity.IObjectData entity);

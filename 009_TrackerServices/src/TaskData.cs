@@ -72,7 +72,7 @@ namespace Tracker.Services
         public List<Data.DataTransfer.Log> GetLog(int taskid)
         {
 
-            var ret = _cont.Log.Include("Status_LogStatusDomain").Include("Task_logTask")
+            var ret = _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
                 .Where(l => l.Task_logTask.ID == taskid)
                 .ToList().Select(Mapper.Map<Tracker.Data.EFDAL.Entity.Log, Data.DataTransfer.Log>).ToList();
             return ret;
@@ -82,7 +82,7 @@ namespace Tracker.Services
         public List<Data.DataTransfer.Log> GetLogInfoList()
         {
 
-            List<Data.DataTransfer.Log> ret = _cont.Log.Include("Status_LogStatusDomain").Include("Task_logTask")
+            List<Data.DataTransfer.Log> ret = _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
                 .ToList().Select(Mapper.Map<Data.EFDAL.Entity.Log, Data.DataTransfer.Log>).OrderBy(l => l.TaskId).ThenBy(l => l.ID).ToList();
 
             return ret;
@@ -93,7 +93,7 @@ namespace Tracker.Services
         {
             // The create range tests the owning task's date and the update range tests the log's
             // own ModifiedDate, both inclusive; an empty word keeps every row.
-            var ret = _cont.Log.Include("Status_LogStatusDomain").Include("Task_logTask")
+            var ret = _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
                 .Where(lo => lo.Task_logTask.CreatedDate.Value >= createStart && lo.Task_logTask.CreatedDate.Value <= createEnd && lo.ModifiedDate >= updateStart && lo.ModifiedDate <= updateEnd
                 && (string.IsNullOrEmpty(word) || ( lo.Description.Contains(word) || lo.Task_logTask.Description.Contains(word) )))
                 .ToList().Select(Mapper.Map<Data.EFDAL.Entity.Log, Data.DataTransfer.Log>).OrderBy(l => l.TaskId).ThenBy(l => l.ID).ToList();

@@ -5,7 +5,6 @@ using System.Windows.Forms;
 using System.IO;
 using System.Diagnostics;
 using Tracker.Data.DataTransfer;
-using Tracker.Data.EFDAL.Interfaces.DecoratorPattern;
 using Tracker.Data.EFDAL.Interfaces.Entity;
 using Tracker.Services;
 using Tracker.Views;
@@ -199,7 +198,7 @@ namespace Tracker.Presenters
                 // Every custom field is first seeded with an empty string, so each row has the
                 // same set of keys and grid columns even when a task has no stored value for some
                 // fields. The stored values below then overwrite these blanks.
-                var task = t.Add(dicValues);
+                dynamic task = t.Add<object>(dicValues);
 
                 foreach (var row in _td.GetTaskField(t.ID))
                 {
@@ -272,7 +271,7 @@ namespace Tracker.Presenters
             }
             // These keys must match the ones built in InitializeTaskView, or a new row would lack
             // columns that the existing rows have.
-            e.NewObject = taskDef.Add(dicValues);
+            e.NewObject = taskDef.Add<object>(dicValues);
         }
 
         public void InitializeTaskViewFilter()

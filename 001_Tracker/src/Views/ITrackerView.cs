@@ -5,6 +5,10 @@ using Tracker.Data.DataTransfer;
 
 namespace Tracker.Views
 {
+    /// <summary>
+    /// Contract for the main screen: inputs and filters are exposed as properties, and user actions
+    /// are raised as events for a presenter to handle.
+    /// </summary>
     public interface ITrackerView
     {
         #region properties
@@ -18,6 +22,7 @@ namespace Tracker.Views
         /// <summary>
         /// Write-only, so the presenter can replace this list but never read it back; items are
         /// typed object.
+        /// Write-only, so the view only receives task and log lists and never hands them back.
         /// </summary>
         BindingList<object> TaskInputView { set; }
         BindingList<Log> LogInputView { set; }
@@ -28,12 +33,18 @@ namespace Tracker.Views
         /// <summary>
         /// Each search has its own Start and End pair; nothing here requires Start to be before
         /// End.
+        /// Each search and report tab has its own start and end pairs for create and update time,
+        /// so changing one tab's range leaves the others untouched.
         /// </summary>
         DateTime DetailCreateTimeEnd { get; set; }
         DateTime DetailCreateTimeStart { get; set; }
         DateTime DetailUpdateTimeEnd { get; set; }
         DateTime DetailUpdateTimeStart { get; set; }
         string DetailSearchWord { get; set; }
+        /// <summary>
+        /// Search results are untyped object lists, so the displayed row type is left to whoever
+        /// fills them.
+        /// </summary>
         List<object> DetailsearchView { get; set; }
 
         DateTime SummaryCreateTimeEnd { get; set; }
@@ -72,6 +83,9 @@ namespace Tracker.Views
         event EventHandler InitializeSummarySearchView;
         event EventHandler InitializeDetailSearchView;
 
+        /// <summary>
+        /// The string argument carries the clicked file link.
+        /// </summary>
         event EventHandler<string> FilesLinkClicked;
     }
 }

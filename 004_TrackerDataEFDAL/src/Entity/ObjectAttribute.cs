@@ -10,7 +10,7 @@ namespace Tracker.Data.EFDAL.Entity
 	/// </summary>
 	[System.Serializable()]
 	[System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
-	[System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="Tracker.Data.EFDAL.Entity", Name="ObjectAttribute")]
+	[System.Data.Entity.Core.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="Tracker.Data.EFDAL.Entity", Name="ObjectAttribute")]
 	[nHydrate.EFCore.Attributes.FieldNameConstants(typeof(Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants))]
 	[System.CodeDom.Compiler.GeneratedCode("nHydrateModelGenerator", "5.1.2")]
 	[System.ComponentModel.DataAnnotations.MetadataType(typeof(Tracker.Data.EFDAL.Interfaces.Entity.Metadata.ObjectAttributeMetadata))]
@@ -36,7 +36,7 @@ namespace Tracker.Data.EFDAL.Entity
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.DisplayNameAttribute("AttributeName")]
 		[System.ComponentModel.Browsable(true)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.String AttributeName
 		{
@@ -67,7 +67,7 @@ namespace Tracker.Data.EFDAL.Entity
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.DisplayNameAttribute("AttributeType")]
 		[System.ComponentModel.Browsable(true)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.String AttributeType
 		{
@@ -98,7 +98,7 @@ namespace Tracker.Data.EFDAL.Entity
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.DisplayNameAttribute("ID")]
 		[System.ComponentModel.Browsable(true)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=true,IsNullable=false)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=true,IsNullable=false)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		[System.ComponentModel.DataAnnotations.Key()]
 		[System.ComponentModel.ReadOnly(true)]
@@ -124,7 +124,7 @@ namespace Tracker.Data.EFDAL.Entity
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.DisplayNameAttribute("ObjectName")]
 		[System.ComponentModel.Browsable(true)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.String ObjectName
 		{
@@ -154,7 +154,7 @@ namespace Tracker.Data.EFDAL.Entity
 		/// </summary>
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.Browsable(false)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.String CreatedBy
 		{
@@ -178,7 +178,7 @@ namespace Tracker.Data.EFDAL.Entity
 		/// </summary>
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.Browsable(false)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.Nullable<System.DateTime> CreatedDate
 		{
@@ -202,7 +202,7 @@ namespace Tracker.Data.EFDAL.Entity
 		/// </summary>
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.Browsable(false)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.String ModifiedBy
 		{
@@ -226,7 +226,7 @@ namespace Tracker.Data.EFDAL.Entity
 		/// </summary>
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.Browsable(false)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.Nullable<System.DateTime> ModifiedDate
 		{
@@ -250,7 +250,7 @@ namespace Tracker.Data.EFDAL.Entity
 		/// </summary>
 		[System.Diagnostics.DebuggerNonUserCodeAttribute()]
 		[System.ComponentModel.Browsable(false)]
-		[System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false,IsNullable=true)]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual System.Byte[] Timestamp
 		{
@@ -404,7 +404,7 @@ namespace Tracker.Data.EFDAL.Entity
 		[System.ComponentModel.Browsable(false)]
 		public virtual bool IsParented
 		{
-			get { return this.EntityState != System.Data.EntityState.Detached; }
+			get { return this.EntityState != System.Data.Entity.EntityState.Detached; }
 		}
 		#endregion
 
@@ -509,15 +509,15 @@ namespace Tracker.Data.EFDAL.Entity
 		/// <value>Tracker.Data.EFDAL.Interfaces.Entity.Collections.IObjectDataCollection</value>
 		[System.Xml.Serialization.XmlIgnoreAttribute()]
 		[System.Xml.Serialization.SoapIgnoreAttribute()]
-		[System.Data.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Tracker.Data.EFDAL.Entity", "FK__ObjectData_ObjectAttribute", "ObjectDataList")]
-		public virtual System.Data.Objects.DataClasses.EntityCollection<Tracker.Data.EFDAL.Entity.ObjectData> ObjectDataList
+		[System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationPropertyAttribute("Tracker.Data.EFDAL.Entity", "FK__ObjectData_ObjectAttribute", "ObjectDataList")]
+		public virtual System.Data.Entity.Core.Objects.DataClasses.EntityCollection<Tracker.Data.EFDAL.Entity.ObjectData> ObjectDataList
 		{
 			get
 			{
-				var value = ((System.Data.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<Tracker.Data.EFDAL.Entity.ObjectData>("Tracker.Data.EFDAL.Entity.FK__ObjectData_ObjectAttribute", "ObjectDataList");
+				var value = ((System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)this).RelationshipManager.GetRelatedCollection<Tracker.Data.EFDAL.Entity.ObjectData>("Tracker.Data.EFDAL.Entity.FK__ObjectData_ObjectAttribute", "ObjectDataList");
 				if ((!value.IsLoaded && (
-				this.EntityState != System.Data.EntityState.Added && 
-				this.EntityState != System.Data.EntityState.Detached)))
+				this.EntityState != System.Data.Entity.EntityState.Added && 
+				this.EntityState != System.Data.Entity.EntityState.Detached)))
 				{
 					value.Load();
 				}

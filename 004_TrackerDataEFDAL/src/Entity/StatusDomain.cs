@@ -15,7 +15,7 @@ namespace Tracker.Data.EFDAL.Entity
 	/// Entity Type: Standard
 	/// </summary>
 	[global::System.Serializable]
-	[global::System.Data.Objects.DataClasses.EdmEntityType(NamespaceName=@"Tracker.Data.EFDAL.Entity", Name=@"StatusDomain")]
+	[global::System.Data.Entity.Core.Objects.DataClasses.EdmEntityType(NamespaceName=@"Tracker.Data.EFDAL.Entity", Name=@"StatusDomain")]
 	[global::nHydrate.EFCore.Attributes.EntityMetadata("StatusDomain", false, true, true, true, "", true, false, false, "dbo")]
 	[global::nHydrate.EFCore.Attributes.FieldNameConstantsAttribute(typeof(FieldNameConstants))]
 	[global::System.ComponentModel.DataAnnotations.MetadataType(typeof(global::Tracker.Data.EFDAL.Interfaces.Entity.Metadata.StatusDomainMetadata))]
@@ -44,7 +44,7 @@ namespace Tracker.Data.EFDAL.Entity
 		#region Properties
 
 		[global::System.ComponentModel.DataAnnotations.Key]
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=true, IsNullable=false)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=true, IsNullable=false)]
 		[global::System.Diagnostics.DebuggerNonUserCode()]
 		[global::System.ComponentModel.Browsable(true)]
 		[global::System.ComponentModel.DisplayName("ID")]
@@ -63,17 +63,17 @@ namespace Tracker.Data.EFDAL.Entity
 				// Entity Framework rejects a different key value once the entity is attached, so a
 				// real change only succeeds on new or detached objects.
 				if ((value == this._iD)) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("ID");
+				this.ReportPropertyChanging("ID");
 				// The assignment sits between ReportPropertyChanging and ReportPropertyChanged so
 				// the Entity Framework change tracker records it. Setting the field outside that
 				// pair would leave SaveChanges unaware of the change.
 				this._iD = value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("ID");
+				this.ReportPropertyChanged("ID");
 			}
 		}
 
 		[global::System.Diagnostics.DebuggerNonUserCode()]
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
 		[global::System.ComponentModel.DisplayName("Status")]
 		[global::System.Runtime.Serialization.DataMemberAttribute()]
 		[global::System.ComponentModel.Browsable(true)]
@@ -97,14 +97,14 @@ namespace Tracker.Data.EFDAL.Entity
 				}
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string>(value, "Status");
 				if (e.Cancel) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("Status");
+				this.ReportPropertyChanging("Status");
 				this._status = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<string>)(e)).Value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("Status");
+				this.ReportPropertyChanged("Status");
 			}
 		}
 
 		[global::System.ComponentModel.Browsable(false)]
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
 		[global::System.Runtime.Serialization.DataMemberAttribute()]
 		[global::System.Diagnostics.DebuggerNonUserCode()]
 		public virtual string CreatedBy
@@ -120,14 +120,14 @@ namespace Tracker.Data.EFDAL.Entity
 			{
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string>(value, "CreatedBy");
 				if (e.Cancel) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("CreatedBy");
+				this.ReportPropertyChanging("CreatedBy");
 				this._createdby = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<string>)(e)).Value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("CreatedBy");
+				this.ReportPropertyChanged("CreatedBy");
 			}
 		}
 
 		[global::System.ComponentModel.Browsable(false)]
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
 		[global::System.Runtime.Serialization.DataMemberAttribute()]
 		[global::System.Diagnostics.DebuggerNonUserCode()]
 		public virtual global::System.Nullable<global::System.DateTime> CreatedDate
@@ -140,13 +140,13 @@ namespace Tracker.Data.EFDAL.Entity
 			{
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<global::System.Nullable<global::System.DateTime>> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<global::System.Nullable<global::System.DateTime>>(value, "CreatedDate");
 				if (e.Cancel) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("CreatedDate");
+				this.ReportPropertyChanging("CreatedDate");
 				this._createddate = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<global::System.Nullable<global::System.DateTime>>)(e)).Value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("CreatedDate");
+				this.ReportPropertyChanged("CreatedDate");
 			}
 		}
 
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
 		[global::System.ComponentModel.Browsable(false)]
 		[global::System.Runtime.Serialization.DataMemberAttribute()]
 		[global::System.Diagnostics.DebuggerNonUserCode()]
@@ -160,13 +160,13 @@ namespace Tracker.Data.EFDAL.Entity
 			{
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string>(value, "ModifiedBy");
 				if (e.Cancel) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("ModifiedBy");
+				this.ReportPropertyChanging("ModifiedBy");
 				this._modifiedby = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<string>)(e)).Value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("ModifiedBy");
+				this.ReportPropertyChanged("ModifiedBy");
 			}
 		}
 
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
 		[global::System.Runtime.Serialization.DataMemberAttribute()]
 		[global::System.ComponentModel.Browsable(false)]
 		[global::System.Diagnostics.DebuggerNonUserCode()]
@@ -180,9 +180,9 @@ namespace Tracker.Data.EFDAL.Entity
 			{
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<global::System.Nullable<global::System.DateTime>> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<global::System.Nullable<global::System.DateTime>>(value, "ModifiedDate");
 				if (e.Cancel) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("ModifiedDate");
+				this.ReportPropertyChanging("ModifiedDate");
 				this._modifieddate = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<global::System.Nullable<global::System.DateTime>>)(e)).Value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("ModifiedDate");
+				this.ReportPropertyChanged("ModifiedDate");
 			}
 		}
 
@@ -190,7 +190,7 @@ namespace Tracker.Data.EFDAL.Entity
 		// cannot address it. The SQL mapping helpers below do list it.
 		[global::System.ComponentModel.Browsable(false)]
 		[global::System.Diagnostics.DebuggerNonUserCode()]
-		[global::System.Data.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmScalarProperty(EntityKeyProperty=false, IsNullable=true)]
 		[global::System.Runtime.Serialization.DataMemberAttribute()]
 		public virtual byte[] Timestamp
 		{
@@ -202,9 +202,9 @@ namespace Tracker.Data.EFDAL.Entity
 			{
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<byte[]> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<byte[]>(value, "Timestamp");
 				if (e.Cancel) return;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanging("Timestamp");
+				this.ReportPropertyChanging("Timestamp");
 				this._timestamp = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<byte[]>)(e)).Value;
-				((global::System.Data.Objects.DataClasses.StructuralObject)(this)).ReportPropertyChanged("Timestamp");
+				this.ReportPropertyChanged("Timestamp");
 			}
 		}
 
@@ -320,7 +320,7 @@ namespace Tracker.Data.EFDAL.Entity
 		{
 			get
 			{
-				return !(((global::System.Data.Objects.DataClasses.EntityObject)(this)).EntityState == global::System.Data.EntityState.Detached);
+				return !(((global::System.Data.Entity.Core.Objects.DataClasses.EntityObject)(this)).EntityState == global::System.Data.Entity.EntityState.Detached);
 			}
 		}
 
@@ -424,21 +424,21 @@ namespace Tracker.Data.EFDAL.Entity
 		/// <summary>
 		/// Represents the 'FK_Status_log_Log_StatusDomain' association.
 		/// </summary>
-		[global::System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty(@"Tracker.Data.EFDAL.Entity", @"FK_Status_log_Log_StatusDomain", @"Status_logLogList")]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty(@"Tracker.Data.EFDAL.Entity", @"FK_Status_log_Log_StatusDomain", @"Status_logLogList")]
 		[global::System.Xml.Serialization.XmlIgnore()]
 		[global::System.Xml.Serialization.SoapIgnore()]
-		public virtual global::System.Data.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Log> Status_logLogList
+		public virtual global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Log> Status_logLogList
 		{
 			get
 			{
-				global::System.Data.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Log> collection = ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)(this)).RelationshipManager.GetRelatedCollection<global::Tracker.Data.EFDAL.Entity.Log>("Tracker.Data.EFDAL.Entity.FK_Status_log_Log_StatusDomain", "Status_logLogList");
+				global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Log> collection = ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)(this)).RelationshipManager.GetRelatedCollection<global::Tracker.Data.EFDAL.Entity.Log>("Tracker.Data.EFDAL.Entity.FK_Status_log_Log_StatusDomain", "Status_logLogList");
 				// Loads from the store at most once per collection. After Load sets IsLoaded,
 				// later reads return the same collection without a query. Load needs an attached
 				// entity, which the state check below ensures.
 				if ((collection.IsLoaded == false))
 				{
-					if (((this.EntityState == global::System.Data.EntityState.Added) 
-								|| (this.EntityState == global::System.Data.EntityState.Detached)))
+					if (((this.EntityState == global::System.Data.Entity.EntityState.Added) 
+								|| (this.EntityState == global::System.Data.Entity.EntityState.Detached)))
 					{
 						// NOP: Entities that are in the Added or Detached state cannot track 
 						// synchronization with a data store, and setting IsLoaded to true causes 
@@ -456,26 +456,26 @@ namespace Tracker.Data.EFDAL.Entity
 		{
 			get
 			{
-				return (global::System.Collections.Generic.ICollection<global::Tracker.Data.EFDAL.Interfaces.Entity.ILog>)(this.Status_logLogList);
+				return (global::System.Collections.Generic.ICollection<global::Tracker.Data.EFDAL.Interfaces.Entity.ILog>)(object)(this.Status_logLogList);
 			}
 		}
 
 		/// <summary>
 		/// Represents the 'FK_Status_task_Task_StatusDomain' association.
 		/// </summary>
-		[global::System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty(@"Tracker.Data.EFDAL.Entity", @"FK_Status_task_Task_StatusDomain", @"Status_taskTaskList")]
+		[global::System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty(@"Tracker.Data.EFDAL.Entity", @"FK_Status_task_Task_StatusDomain", @"Status_taskTaskList")]
 		[global::System.Xml.Serialization.XmlIgnore()]
 		[global::System.Xml.Serialization.SoapIgnore()]
-		public virtual global::System.Data.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Task> Status_taskTaskList
+		public virtual global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Task> Status_taskTaskList
 		{
 			get
 			{
-				global::System.Data.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Task> collection = ((global::System.Data.Objects.DataClasses.IEntityWithRelationships)(this)).RelationshipManager.GetRelatedCollection<global::Tracker.Data.EFDAL.Entity.Task>("Tracker.Data.EFDAL.Entity.FK_Status_task_Task_StatusDomain", "Status_taskTaskList");
+				global::System.Data.Entity.Core.Objects.DataClasses.EntityCollection<global::Tracker.Data.EFDAL.Entity.Task> collection = ((global::System.Data.Entity.Core.Objects.DataClasses.IEntityWithRelationships)(this)).RelationshipManager.GetRelatedCollection<global::Tracker.Data.EFDAL.Entity.Task>("Tracker.Data.EFDAL.Entity.FK_Status_task_Task_StatusDomain", "Status_taskTaskList");
 				// Same lazy-load rule as Status_logLogList, applied to the related tasks.
 				if ((collection.IsLoaded == false))
 				{
-					if (((this.EntityState == global::System.Data.EntityState.Added) 
-								|| (this.EntityState == global::System.Data.EntityState.Detached)))
+					if (((this.EntityState == global::System.Data.Entity.EntityState.Added) 
+								|| (this.EntityState == global::System.Data.Entity.EntityState.Detached)))
 					{
 						// NOP: Entities that are in the Added or Detached state cannot track 
 						// synchronization with a data store, and setting IsLoaded to true causes 
@@ -493,7 +493,7 @@ namespace Tracker.Data.EFDAL.Entity
 		{
 			get
 			{
-				return (global::System.Collections.Generic.ICollection<global::Tracker.Data.EFDAL.Interfaces.Entity.ITask>)(this.Status_taskTaskList);
+				return (global::System.Collections.Generic.ICollection<global::Tracker.Data.EFDAL.Interfaces.Entity.ITask>)(object)(this.Status_taskTaskList);
 			}
 		}
 		#endregion
@@ -869,7 +869,7 @@ namespace Tracker.Data.EFDAL.Entity
 		#region IEntityWithContext
 
 		// The context is held only in _internalContext; this class never assigns it itself.
-		global::Tracker.Data.EFDAL.Entity.DataEntities IEntityWithContext.Context
+		global::Tracker.Data.EFDAL.DataEntities IEntityWithContext.Context
 		{
 			get
 			{
@@ -880,7 +880,7 @@ namespace Tracker.Data.EFDAL.Entity
 				this._internalContext = value;
 			}
 		}
-		private global::Tracker.Data.EFDAL.Entity.DataEntities _internalContext = null;
+		private global::Tracker.Data.EFDAL.DataEntities _internalContext = null;
 
 		#endregion
 		#region IAuditable

@@ -38,7 +38,7 @@ namespace Tracker.Data.EFDAL.Interfaces.Entity
 		#region Navigation Properties
 		[System.Xml.Serialization.XmlIgnore]
 		[System.Xml.Serialization.SoapIgnore]
-		[System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK__ObjectData_ObjectAttribute", "ObjectDataList")]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK__ObjectData_ObjectAttribute", "ObjectDataList")]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		System.Collections.Generic.ICollection<Tracker.Data.EFDAL.Interfaces.Entity.IObjectData> ObjectDataList { get; }
 	

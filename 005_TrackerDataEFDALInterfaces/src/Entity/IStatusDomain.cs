@@ -28,13 +28,13 @@ namespace Tracker.Data.EFDAL.Interfaces.Entity
 		#region Navigation Properties
 		[System.Xml.Serialization.XmlIgnore]
 		[System.Xml.Serialization.SoapIgnore]
-		[System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Status_log_Log_StatusDomain", "Status_logLogList")]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Status_log_Log_StatusDomain", "Status_logLogList")]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		System.Collections.Generic.ICollection<Tracker.Data.EFDAL.Interfaces.Entity.ILog> Status_logLogList { get; }
 	
 		[System.Xml.Serialization.XmlIgnore]
 		[System.Xml.Serialization.SoapIgnore]
-		[System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Status_task_Task_StatusDomain", "Status_taskTaskList")]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Status_task_Task_StatusDomain", "Status_taskTaskList")]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		System.Collections.Generic.ICollection<Tracker.Data.EFDAL.Interfaces.Entity.ITask> Status_taskTaskList { get; }
 	

@@ -38,7 +38,7 @@ namespace Tracker.Data.EFDAL.Interfaces.Entity
 		#region Navigation Properties
 		[System.Xml.Serialization.XmlIgnore]
 		[System.Xml.Serialization.SoapIgnore]
-		[System.Data.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Task_log_Log_Task", "Task_logLogList")]
+		[System.Data.Entity.Core.Objects.DataClasses.EdmRelationshipNavigationProperty("Tracker.Data.EFDAL.Interfaces.Entity", "FK_Task_log_Log_Task", "Task_logLogList")]
 		[System.Runtime.Serialization.DataMemberAttribute()]
 		System.Collections.Generic.ICollection<Tracker.Data.EFDAL.Interfaces.Entity.ILog> Task_logLogList { get; }
 	
