@@ -1,40 +1,43 @@
 ' The options window: the custom task fields, the statuses and the root path of the task folders.
 ' OptionPresenter fills the lists and the path and handles the events this form raises.
+Imports Tracker.Data.DataTransfer
+Imports Tracker.Views
+
 Public Class OptionForm
-    Implements Tracker.Views.IOptionView
+    Implements IOptionView
 
-    Public Event RefreshTaskFieldsEvent As EventHandler Implements Tracker.Views.IOptionView.RefreshTaskFieldsEvent
-    Public Event DeleteTaskFieldDomainEvent As EventHandler(Of Tracker.Data.DataTransfer.ObjectAttribute) Implements Tracker.Views.IOptionView.DeleteTaskFieldDomainEvent
-    Public Event RefreshRootPathEvent As EventHandler Implements Tracker.Views.IOptionView.RefreshRootPathEvent
-    Public Event ChangeRootPathEvent As EventHandler Implements Tracker.Views.IOptionView.ChangeRootPathEvent
-    Public Event RefreshStatusDomainEvent As EventHandler Implements Tracker.Views.IOptionView.RefreshStatusDomainEvent
-    Public Event DeleteStatusDomainEvent As EventHandler(Of Tracker.Data.DataTransfer.StatusDomain) Implements Tracker.Views.IOptionView.DeleteStatusDomainEvent
-    Public Event UpdateStatusDomainEvent As EventHandler(Of Tracker.Data.DataTransfer.StatusDomain) Implements Tracker.Views.IOptionView.UpdateStatusDomainEvent
+    Public Event RefreshTaskFieldsEvent As EventHandler Implements IOptionView.RefreshTaskFieldsEvent
+    Public Event DeleteTaskFieldDomainEvent As EventHandler(Of ObjectAttribute) Implements IOptionView.DeleteTaskFieldDomainEvent
+    Public Event RefreshRootPathEvent As EventHandler Implements IOptionView.RefreshRootPathEvent
+    Public Event ChangeRootPathEvent As EventHandler Implements IOptionView.ChangeRootPathEvent
+    Public Event RefreshStatusDomainEvent As EventHandler Implements IOptionView.RefreshStatusDomainEvent
+    Public Event DeleteStatusDomainEvent As EventHandler(Of StatusDomain) Implements IOptionView.DeleteStatusDomainEvent
+    Public Event UpdateStatusDomainEvent As EventHandler(Of StatusDomain) Implements IOptionView.UpdateStatusDomainEvent
 
-    Private _taskFieldView As System.ComponentModel.BindingList(Of Tracker.Data.DataTransfer.ObjectAttribute)
-    Private _statusDomainView As System.ComponentModel.BindingList(Of Tracker.Data.DataTransfer.StatusDomain)
+    Private _taskFieldView As System.ComponentModel.BindingList(Of ObjectAttribute)
+    Private _statusDomainView As System.ComponentModel.BindingList(Of StatusDomain)
 
-    Public Property TaskFieldView As System.ComponentModel.BindingList(Of Tracker.Data.DataTransfer.ObjectAttribute) Implements Tracker.Views.IOptionView.TaskFieldView
+    Public Property TaskFieldView As System.ComponentModel.BindingList(Of ObjectAttribute) Implements IOptionView.TaskFieldView
         Get
             Return _taskFieldView
         End Get
-        Set(value As System.ComponentModel.BindingList(Of Tracker.Data.DataTransfer.ObjectAttribute))
+        Set(value As System.ComponentModel.BindingList(Of ObjectAttribute))
             _taskFieldView = value
             gridTaskFields.DataSource = value
         End Set
     End Property
 
-    Public Property StatusDomainView As System.ComponentModel.BindingList(Of Tracker.Data.DataTransfer.StatusDomain) Implements Tracker.Views.IOptionView.StatusDomainView
+    Public Property StatusDomainView As System.ComponentModel.BindingList(Of StatusDomain) Implements IOptionView.StatusDomainView
         Get
             Return _statusDomainView
         End Get
-        Set(value As System.ComponentModel.BindingList(Of Tracker.Data.DataTransfer.StatusDomain))
+        Set(value As System.ComponentModel.BindingList(Of StatusDomain))
             _statusDomainView = value
             gridStatus.DataSource = value
         End Set
     End Property
 
-    Public Property RootPath As String Implements Tracker.Views.IOptionView.RootPath
+    Public Property RootPath As String Implements IOptionView.RootPath
         Get
             Return txtRootPath.Text
         End Get
@@ -57,14 +60,14 @@ Public Class OptionForm
     ' row without raising UserDeletingRow).
     Private Sub btnDeleteField_Click(sender As Object, e As EventArgs) Handles btnDeleteField.Click
         If gridTaskFields.CurrentRow Is Nothing Then Return
-        Dim field As Tracker.Data.DataTransfer.ObjectAttribute = gridTaskFields.CurrentRow.DataBoundItem
+        Dim field As ObjectAttribute = gridTaskFields.CurrentRow.DataBoundItem
         RaiseEvent DeleteTaskFieldDomainEvent(Me, field)
         _taskFieldView.Remove(field)
     End Sub
 
     Private Sub btnDeleteStatus_Click(sender As Object, e As EventArgs) Handles btnDeleteStatus.Click
         If gridStatus.CurrentRow Is Nothing Then Return
-        Dim status As Tracker.Data.DataTransfer.StatusDomain = gridStatus.CurrentRow.DataBoundItem
+        Dim status As StatusDomain = gridStatus.CurrentRow.DataBoundItem
         RaiseEvent DeleteStatusDomainEvent(Me, status)
         _statusDomainView.Remove(status)
     End Sub
@@ -83,7 +86,7 @@ Public Class OptionForm
     ' afterwards, so that it shows the ID it was stored under and a later edit updates that row.
     Private Sub gridStatus_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles gridStatus.CellValueChanged
         If e.RowIndex < 0 Then Return
-        Dim status As Tracker.Data.DataTransfer.StatusDomain = gridStatus.Rows(e.RowIndex).DataBoundItem
+        Dim status As StatusDomain = gridStatus.Rows(e.RowIndex).DataBoundItem
         If status Is Nothing Then Return
         RaiseEvent UpdateStatusDomainEvent(Me, status)
         If status.ID = 0 Then BeginInvoke(New MethodInvoker(AddressOf RefreshStatuses))
