@@ -91,7 +91,7 @@ public abstract class Board
     protected static Task Pick(IRenderedComponent<IComponent> cut, string label, int id, string name)
     {
         var select = cut.FindComponents<MudSelect<FilterBarItemModel>>().First(f => f.Instance.Label == label);
-        return select.InvokeAsync(() => select.Instance.ValueChanged.InvokeAsync(new FilterBarItemModel(id, name)));
+        return select.InvokeAsync(() => select.Instance.SelectOption(new FilterBarItemModel(id, name)));
     }
 
     protected static Task Type(IRenderedComponent<IComponent> cut, string label, string text)

@@ -46,12 +46,35 @@ public class BoardJobs : Board
         var t = await Tree();
         await Job(t, "Работа в продажах", 10);
         var other = await Add("Aspects", new { Name = "Проекты" });
+        var workshop = await Add("SubAspects", new { Aspect = other, Name = "Цех сборки", Article = "21" });
+        var store = await Add("SubAspects", new { Aspect = other, Name = "Склад", Article = "22" });
+        var goal = await Add("TacticalTask", new { Aspect = other, SubAspect = workshop, Code = 0, Article = "210", Name = "Цель цеха", StopDate = Deadline });
+        await Add("NodalTask", new { Aspect = other, SubAspect = workshop, TacticalTask = goal, Code = 0, Article = "2100", Name = "Узел цеха", StopDate = Deadline });
         await Add("JobTask", new { Aspect = other, Name = "Работа в проектах", ProgressMax = 100 });
         var cut = RenderBoard("Работа в проектах");
         await Pick(cut, "АСПЕКТЫ", t.aspect, "Продажи");
         cut.WaitForAssertion(() => Assert.IsFalse(cut.Markup.Contains("Работа в проектах")));
         StringAssert.Contains(cut.Markup, "Работа в продажах");
+
+        // A higher choice changes below chosen levels: each lower list offers the items under it, once.
+        await Pick(cut, "ПОДАСПЕКТЫ", t.sub, "Продажи B2B");
+        await Pick(cut, "ТАКТИЧЕСКИЕ ЦЕЛИ", t.goal, "Цель продаж");
+        await Pick(cut, "УЗЛОВЫЕ ЗАДАЧИ", t.nodal, "Узел продаж");
+        await Pick(cut, "АСПЕКТЫ", other, "Проекты");
+        cut.WaitForAssertion(() => StringAssert.Contains(cut.Markup, "Работа в проектах"));
+        Assert.IsFalse(cut.Markup.Contains("Работа в продажах"));
+        CollectionAssert.AreEqual(new[] { "Цех сборки", "Склад" }, Offered(cut, "ПОДАСПЕКТЫ"));
+        CollectionAssert.AreEqual(new[] { "Цель цеха" }, Offered(cut, "ТАКТИЧЕСКИЕ ЦЕЛИ"));
+        CollectionAssert.AreEqual(new[] { "Узел цеха" }, Offered(cut, "УЗЛОВЫЕ ЗАДАЧИ"));
+        await Pick(cut, "ПОДАСПЕКТЫ", workshop, "Цех сборки");
+        await Pick(cut, "ТАКТИЧЕСКИЕ ЦЕЛИ", goal, "Цель цеха");
+        await Pick(cut, "ПОДАСПЕКТЫ", store, "Склад");
+        Assert.AreEqual(0, Offered(cut, "ТАКТИЧЕСКИЕ ЦЕЛИ").Length + Offered(cut, "УЗЛОВЫЕ ЗАДАЧИ").Length);
     }
+
+    static string[] Offered(IRenderedComponent<MainLayout> cut, string label) =>
+        cut.FindComponents<MudSelect<FilterBarItemModel>>().First(f => f.Instance.Label == label)
+            .FindComponents<MudSelectItem<FilterBarItemModel>>().Select(i => i.Instance.Value!.Name).ToArray();
 
     [TestMethod] // B4
     public async Task RefreshReloads()

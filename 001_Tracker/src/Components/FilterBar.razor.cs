@@ -64,15 +64,15 @@ public partial class FilterBar : ComponentBase
     /// </summary>
     private void OnClickAspectValue(FilterBarItemModel selected)
     {
-        subAspectsComboxItems.Clear();
-        tacticalComboxItems.Clear();
-        nodalComboxItems.Clear();
         // Resetting the lower selects is needed because their current values may not exist in the
-        // narrowed lists; the returned tasks are not awaited, so the resets may finish after the
-        // callback below fires.
+        // narrowed lists; each reset runs that level's handler, which refills the lists below it,
+        // so the lists are emptied after the resets.
         mudSelect_subAspects.ResetAsync();
         mudSelect_tactiacl.ResetAsync();
         mudSelect_nodal.ResetAsync();
+        subAspectsComboxItems.Clear();
+        tacticalComboxItems.Clear();
+        nodalComboxItems.Clear();
 
         if (selected != null)
         {
@@ -137,10 +137,10 @@ public partial class FilterBar : ComponentBase
     /// </summary>
     private void OnClickSubAspectValue(FilterBarItemModel selected)
     {
-        tacticalComboxItems.Clear();
-        nodalComboxItems.Clear();
          mudSelect_tactiacl.ResetAsync();
          mudSelect_nodal.ResetAsync();
+        tacticalComboxItems.Clear();
+        nodalComboxItems.Clear();
 
         if (selected != null)
         {
@@ -185,8 +185,8 @@ public partial class FilterBar : ComponentBase
     /// </summary>
     private void OnClickTacticValue(FilterBarItemModel selected)
     {
-        nodalComboxItems.Clear();
         mudSelect_nodal.ResetAsync();
+        nodalComboxItems.Clear();
 
         if (selected != null)
         {
