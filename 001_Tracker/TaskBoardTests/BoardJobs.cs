@@ -105,6 +105,9 @@ public class BoardJobs : Board
     public async Task AddTacticalGoal()
     {
         var t = await Tree();
+        var full = await Add("SubAspects", new { Aspect = t.aspect, Name = "Продажи B2C", Article = "12" });
+        for (var code = 0; code < 10; code++)
+            await Add("TacticalTask", new { Aspect = t.aspect, SubAspect = full, Code = code, Article = "12" + code, Name = "Цель B2C", StopDate = Deadline });
         var cut = await RenderPart<AddTacticalDialog>();
         await Click(cut, "Добавить");
         CollectionAssert.Contains(Messages().ToList(), "Не выбран АСПЕКТ!");
@@ -121,6 +124,12 @@ public class BoardJobs : Board
         var goal = (await List<TacticalTask>("TacticalTask")).Single(x => x.Name == Name(5));
         Assert.AreEqual("111", goal.Article);
         Assert.AreEqual(1, goal.Code);
+        // a sub-aspect whose ten codes are used gets no article from the one chosen before
+        await Pick(cut, "ПОДАСПЕКТЫ", full, "Продажи B2C");
+        CollectionAssert.Contains(Messages().ToList(), "Достигнуто максимальное количество ТЦ в данном подаспекте! Удалите или измените существующие цели");
+        await Click(cut, "Добавить");
+        CollectionAssert.Contains(Messages().ToList(), "Неправильная длина номера цели! Должно быть 3 символа");
+        Assert.AreEqual(10, (await List<TacticalTask>("TacticalTask")).Count(x => x.SubAspect == full));
     }
 
     [TestMethod] // B6, and the nodal code: goal code plus the first free digit

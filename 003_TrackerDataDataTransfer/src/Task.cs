@@ -18,14 +18,15 @@ namespace Tracker.Data.DataTransfer
     public class Task: ITask, IDTO
     {
         /// <summary>
-        /// Built on the first call to Add and then reused, so later calls get the property names
-        /// and type T from that first call.
+        /// Built on the first call to Add with a given type T and set of names, and then reused
+        /// for calls with the same ones.
         /// </summary>
-        static Type ExtendedType = null;
+        static Dictionary<string, Type> ExtendedTypes = new Dictionary<string, Type>();
         public object Add<T>(Dictionary<string, object> d)
         {
-           
-            if (ExtendedType == null)
+            var typeKey = typeof(T).FullName + "|" + string.Join("|", d.Keys);
+            Type ExtendedType;
+            if (!ExtendedTypes.TryGetValue(typeKey, out ExtendedType))
             {
                 
                 AssemblyName assemblyName = new AssemblyName("WindowsFormsApplication3_datagrid");
@@ -63,7 +64,7 @@ namespace Tracker.Data.DataTransfer
                 }
                
                 
-                ExtendedType = typeBuilder.CreateType();
+                ExtendedType = ExtendedTypes[typeKey] = typeBuilder.CreateType();
             }
 
             // Needs the parameterless constructor, which is why Task() is kept public.
@@ -108,9 +109,8 @@ namespace Tracker.Data.DataTransfer
 
         public void Set<T>(string key, T value)
         {
-            // An unknown key throws from the indexer, and a key holding null throws here. Only
-            // keys with a non-null value can be set.
-            if (dictionary[key] == null)
+            // An unknown key throws here; a key holding null can be set like any other.
+            if (!dictionary.ContainsKey(key))
                 throw new Exception();
                 dictionary[key] = value;
            

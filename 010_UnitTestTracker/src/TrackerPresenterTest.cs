@@ -102,7 +102,7 @@ namespace UnitTestTracker
             return view;
         }
 
-        // The first row built fixes the columns of all rows: use a field that is one of them.
+        // A field that the rows carry as a column.
         private static string Field(object row)
         {
             return Data.GetTaskField().Select(f => f.AttributeName).First(n => row.GetType().GetProperty(n) != null);
@@ -217,6 +217,12 @@ namespace UnitTestTracker
 
             view.DeleteLog += Raise.Event<EventHandler<Log>>(view, log);
             Data.GetLog(task.ID).Should().NotContain(l => l.ID == log.ID);
+
+            // a task whose logs are all deleted shows an empty log list, not the last task's
+            var other = NewTask(Unique("no logs "));
+            view.DeleteLog += Raise.Event<EventHandler<Log>>(view, Data.GetLog(other.ID).Single());
+            view.InitializeLogView += Raise.Event<EventHandler<Task>>(view, other);
+            logs.Should().BeEmpty();
         }
 
         [TestMethod]
@@ -292,6 +298,16 @@ namespace UnitTestTracker
             Column(tasks.Single(t => ((Task)t).ID == stored.ID), field.AttributeName).Should().Be("ACME");
             Column(tasks.Single(t => ((Task)t).ID == blank.ID), field.AttributeName).Should().Be(string.Empty);
             tasks.AddNew().GetType().Should().Be(tasks[0].GetType());
+
+            // a field added later is a column of the rows built next; a stored empty value can be changed
+            var added = Data.UpdateTaskFieldDomain(new ObjectAttribute { AttributeName = Unique("Field"), ObjectName = "task" });
+            Data.UpdateTaskField(new ObjectData { Key = blank.ID, AttributeId = added.ID, Value = null });
+            view.InitializeTaskView += Raise.Event();
+            var row = tasks.Single(t => ((Task)t).ID == blank.ID);
+            Column(row, added.AttributeName).Should().BeNull();
+            row.GetType().GetProperty(added.AttributeName).SetValue(row, "Initech", null);
+            Column(row, added.AttributeName).Should().Be("Initech");
+            Data.DeleteTaskFieldDomain(added);
         }
     }
 }

@@ -219,7 +219,7 @@ namespace Tracker.Components
                         // Each job contributes its own share in percent, so jobs with large
                         // ProgressMax weigh no more than small ones. A ProgressMax of zero gives
                         // NaN or infinity here rather than an exception, since the division is
-                        // done in double.
+                        // done in double; the check below turns either into 0.
                         temp += ((double)nt.Progress / (double)nt.ProgressMax) * 100;
                     }
                 }
@@ -230,9 +230,8 @@ namespace Tracker.Components
             result = (temp / (cnt * 100)) * 100;
             result = Math.Round(result, 2);
 
-            // Only NaN is caught; an infinite value from a child with ProgressMax zero passes
-            // through unchanged.
-            if (Double.IsNaN(result))
+            // An infinite value from a child with ProgressMax zero is caught too.
+            if (Double.IsNaN(result) || Double.IsInfinity(result))
             {
                 result = 0;
             }

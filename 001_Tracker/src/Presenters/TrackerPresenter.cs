@@ -221,12 +221,6 @@ namespace Tracker.Presenters
             else
             {
                 var logView = new BindingList<Log>(_td.GetLog(t.ID).OrderBy(ddd => ddd.ID).ToList());
-                // When the task has no logs, this returns early and leaves the previous log grid
-                // and FilePath as they were, so the folder link is not updated for an empty task.
-                if (logView.Count < 1)
-                {
-                    return;
-                }
                 logView.AddingNew += AddNewLog;
                 _tv.LogInputView = logView;
                 var taskdes = t == null? "not existing": t.Description;

@@ -430,6 +430,10 @@ public class AddTacticalDialog : ComponentBase
             {
                 if (article.ID == selestBarData.subAspectsID)
                 {
+                    // A code proposed for the sub-aspect chosen before is dropped first, keeping
+                    // only the aspect digit.
+                    if (taskArticle.Length > 1)
+                        taskArticle = taskArticle.Remove(1);
                     // The first free slot wins. For example, if the sub-aspect Article is "12" and
                     // codes 0, 1 and 3 are taken, taskArticle becomes "122".
                     for (var i = 0; i < codes.Length; i++)
@@ -449,9 +453,8 @@ public class AddTacticalDialog : ComponentBase
                         }
                     }
 
-                    // If all ten slots are taken, taskArticle is left unchanged. It stays shorter
-                    // than three characters when it held only the aspect digit or was empty, and
-                    // that is the only case that raises the limit message.
+                    // If all ten slots are taken, taskArticle keeps only the aspect digit or
+                    // stays empty, which raises the limit message.
                     if (taskArticle.Length < 3)
                     {
                         Snackbar.Add(
