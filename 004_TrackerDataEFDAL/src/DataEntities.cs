@@ -27,6 +27,8 @@ namespace Tracker.Data.EFDAL
 	public class DataEntities : ObjectContext, IDataEntities, IContext
 	{
 		protected ContextStartup _contextStartup = new ContextStartup((string)null);
+		// The connection string given to a constructor, for IsValidConnection; null when it came from the configuration.
+		private string _connectionString = null;
 		private Random _rnd = new Random();
 
 		#region Table Members
@@ -84,6 +86,7 @@ namespace Tracker.Data.EFDAL
 	    public DataEntities(ContextStartup contextStartup, string connectionString) : base(Util.ConvertNormalCS2EF(connectionString, contextStartup.CurrentPlatform), "DataEntities")
 	    {
 	        this._contextStartup = contextStartup;
+	        this._connectionString = Util.StripEFCS2Normal(connectionString);
 	        this.CurrentPlatform = contextStartup.CurrentPlatform;
 	        this.ContextOptions.LazyLoadingEnabled = contextStartup.AllowLazyLoading;
 	        this.CommandTimeout = contextStartup.CommandTimeout;
@@ -95,6 +98,7 @@ namespace Tracker.Data.EFDAL
 		/// </summary>
 		public DataEntities(string connectionString) : base(Util.ConvertNormalCS2EF(connectionString), "DataEntities")
 		{
+			this._connectionString = Util.StripEFCS2Normal(connectionString);
 			this.CurrentPlatform = Util.GetDefinedPlatform();
 			this.OnContextCreated();
 		}
@@ -104,6 +108,7 @@ namespace Tracker.Data.EFDAL
 		/// </summary>
 		public DataEntities(System.Data.Entity.Core.EntityClient.EntityConnection connection) : base(connection, "DataEntities")
 		{
+			this._connectionString = Util.StripEFCS2Normal(connection.ConnectionString);
 			this.CurrentPlatform = Util.GetDefinedPlatform();
 			this.OnContextCreated();
 		}
@@ -547,14 +552,15 @@ namespace Tracker.Data.EFDAL
 		/// <returns>True if connection is valid, otherwise false</returns>
 		public virtual bool IsValidConnection(bool checkVersion)
 		{
-			if (string.IsNullOrEmpty(GetConnectionString())) return false;
+			var connectionString = _connectionString ?? GetConnectionString();
+			if (string.IsNullOrEmpty(connectionString)) return false;
 
-			var id = DataEntities.GetDatabaseExtendedProperty(GetConnectionString(), "ModelKey");
+			var id = DataEntities.GetDatabaseExtendedProperty(connectionString, "ModelKey");
 			if (string.Compare(this.ModelKey, id, true) != 0) return false;
 
 			if (checkVersion)
 			{
-				var version = DataEntities.GetDatabaseExtendedProperty(GetConnectionString(), "dbVersion");
+				var version = DataEntities.GetDatabaseExtendedProperty(connectionString, "dbVersion");
 				if (version != this.Version) return false;
 			}
 

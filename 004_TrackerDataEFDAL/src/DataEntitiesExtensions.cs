@@ -459,7 +459,7 @@ namespace Tracker.Data.EFDAL
 			if (parsed.Length != 2) throw new Exception("Invalid selector");
 			var val = parsed.Last();
 			var e = (Tracker.Data.EFDAL.Entity.Log.FieldNameConstants)Enum.Parse(typeof(Tracker.Data.EFDAL.Entity.Log.FieldNameConstants), val, true);
-			item.SetValue(e, newValue);
+			item.SetValue(e, newValue, fixLength);
 		}
 		
 		/// <summary>
@@ -480,7 +480,7 @@ namespace Tracker.Data.EFDAL
 			if (parsed.Length != 2) throw new Exception("Invalid selector");
 			var val = parsed.Last();
 			var e = (Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants)Enum.Parse(typeof(Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants), val, true);
-			item.SetValue(e, newValue);
+			item.SetValue(e, newValue, fixLength);
 		}
 		
 		/// <summary>
@@ -501,7 +501,7 @@ namespace Tracker.Data.EFDAL
 			if (parsed.Length != 2) throw new Exception("Invalid selector");
 			var val = parsed.Last();
 			var e = (Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants)Enum.Parse(typeof(Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants), val, true);
-			item.SetValue(e, newValue);
+			item.SetValue(e, newValue, fixLength);
 		}
 		
 		/// <summary>
@@ -522,7 +522,7 @@ namespace Tracker.Data.EFDAL
 			if (parsed.Length != 2) throw new Exception("Invalid selector");
 			var val = parsed.Last();
 			var e = (Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants)Enum.Parse(typeof(Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants), val, true);
-			item.SetValue(e, newValue);
+			item.SetValue(e, newValue, fixLength);
 		}
 		
 		/// <summary>
@@ -543,7 +543,7 @@ namespace Tracker.Data.EFDAL
 			if (parsed.Length != 2) throw new Exception("Invalid selector");
 			var val = parsed.Last();
 			var e = (Tracker.Data.EFDAL.Entity.Task.FieldNameConstants)Enum.Parse(typeof(Tracker.Data.EFDAL.Entity.Task.FieldNameConstants), val, true);
-			item.SetValue(e, newValue);
+			item.SetValue(e, newValue, fixLength);
 		}
 
         /// <summary>
@@ -613,88 +613,90 @@ namespace Tracker.Data.EFDAL
             if ((paging.RecordCount % pagesize) != 0) paging.PageCount += 1;
 
             var query = item.Where(where);
+            IOrderedQueryable<Tracker.Data.EFDAL.Entity.Log> sorted = null;
             foreach (var d in orderByList)
             {
                 switch (d.Field)
                 {
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.Description:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Description);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Description) : sorted.ThenBy((x) => x.Description);
                         else
-                            query = query.OrderByDescending((x) => x.Description);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Description) : sorted.ThenByDescending((x) => x.Description);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.Hours:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Hours);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Hours) : sorted.ThenBy((x) => x.Hours);
                         else
-                            query = query.OrderByDescending((x) => x.Hours);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Hours) : sorted.ThenByDescending((x) => x.Hours);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.ID:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ID) : sorted.ThenBy((x) => x.ID);
                         else
-                            query = query.OrderByDescending((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ID) : sorted.ThenByDescending((x) => x.ID);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.Note:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Note);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Note) : sorted.ThenBy((x) => x.Note);
                         else
-                            query = query.OrderByDescending((x) => x.Note);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Note) : sorted.ThenByDescending((x) => x.Note);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.StatusId:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.StatusId);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.StatusId) : sorted.ThenBy((x) => x.StatusId);
                         else
-                            query = query.OrderByDescending((x) => x.StatusId);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.StatusId) : sorted.ThenByDescending((x) => x.StatusId);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.TaskId:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.TaskId);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.TaskId) : sorted.ThenBy((x) => x.TaskId);
                         else
-                            query = query.OrderByDescending((x) => x.TaskId);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.TaskId) : sorted.ThenByDescending((x) => x.TaskId);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.UpdateTime:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.UpdateTime);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.UpdateTime) : sorted.ThenBy((x) => x.UpdateTime);
                         else
-                            query = query.OrderByDescending((x) => x.UpdateTime);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.UpdateTime) : sorted.ThenByDescending((x) => x.UpdateTime);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.CreatedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedDate) : sorted.ThenBy((x) => x.CreatedDate);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedDate) : sorted.ThenByDescending((x) => x.CreatedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.CreatedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedBy) : sorted.ThenBy((x) => x.CreatedBy);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedBy) : sorted.ThenByDescending((x) => x.CreatedBy);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.ModifiedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedDate) : sorted.ThenBy((x) => x.ModifiedDate);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedDate) : sorted.ThenByDescending((x) => x.ModifiedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Log.FieldNameConstants.ModifiedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedBy) : sorted.ThenBy((x) => x.ModifiedBy);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedBy) : sorted.ThenByDescending((x) => x.ModifiedBy);
                         break;
                 }
             }
+            if (sorted == null) query = query.OrderBy((x) => x.ID);
             var retval = query.Skip((page - 1) * pagesize).Take(pagesize).ToList();
 
             return retval;
@@ -767,67 +769,69 @@ namespace Tracker.Data.EFDAL
             if ((paging.RecordCount % pagesize) != 0) paging.PageCount += 1;
 
             var query = item.Where(where);
+            IOrderedQueryable<Tracker.Data.EFDAL.Entity.ObjectAttribute> sorted = null;
             foreach (var d in orderByList)
             {
                 switch (d.Field)
                 {
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.AttributeName:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.AttributeName);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.AttributeName) : sorted.ThenBy((x) => x.AttributeName);
                         else
-                            query = query.OrderByDescending((x) => x.AttributeName);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.AttributeName) : sorted.ThenByDescending((x) => x.AttributeName);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.AttributeType:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.AttributeType);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.AttributeType) : sorted.ThenBy((x) => x.AttributeType);
                         else
-                            query = query.OrderByDescending((x) => x.AttributeType);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.AttributeType) : sorted.ThenByDescending((x) => x.AttributeType);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.ID:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ID) : sorted.ThenBy((x) => x.ID);
                         else
-                            query = query.OrderByDescending((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ID) : sorted.ThenByDescending((x) => x.ID);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.ObjectName:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ObjectName);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ObjectName) : sorted.ThenBy((x) => x.ObjectName);
                         else
-                            query = query.OrderByDescending((x) => x.ObjectName);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ObjectName) : sorted.ThenByDescending((x) => x.ObjectName);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.CreatedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedDate) : sorted.ThenBy((x) => x.CreatedDate);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedDate) : sorted.ThenByDescending((x) => x.CreatedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.CreatedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedBy) : sorted.ThenBy((x) => x.CreatedBy);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedBy) : sorted.ThenByDescending((x) => x.CreatedBy);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.ModifiedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedDate) : sorted.ThenBy((x) => x.ModifiedDate);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedDate) : sorted.ThenByDescending((x) => x.ModifiedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectAttribute.FieldNameConstants.ModifiedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedBy) : sorted.ThenBy((x) => x.ModifiedBy);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedBy) : sorted.ThenByDescending((x) => x.ModifiedBy);
                         break;
                 }
             }
+            if (sorted == null) query = query.OrderBy((x) => x.ID);
             var retval = query.Skip((page - 1) * pagesize).Take(pagesize).ToList();
 
             return retval;
@@ -900,67 +904,69 @@ namespace Tracker.Data.EFDAL
             if ((paging.RecordCount % pagesize) != 0) paging.PageCount += 1;
 
             var query = item.Where(where);
+            IOrderedQueryable<Tracker.Data.EFDAL.Entity.ObjectData> sorted = null;
             foreach (var d in orderByList)
             {
                 switch (d.Field)
                 {
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.AttributeId:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.AttributeId);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.AttributeId) : sorted.ThenBy((x) => x.AttributeId);
                         else
-                            query = query.OrderByDescending((x) => x.AttributeId);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.AttributeId) : sorted.ThenByDescending((x) => x.AttributeId);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.ID:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ID) : sorted.ThenBy((x) => x.ID);
                         else
-                            query = query.OrderByDescending((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ID) : sorted.ThenByDescending((x) => x.ID);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.Key:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Key);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Key) : sorted.ThenBy((x) => x.Key);
                         else
-                            query = query.OrderByDescending((x) => x.Key);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Key) : sorted.ThenByDescending((x) => x.Key);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.Value:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Value);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Value) : sorted.ThenBy((x) => x.Value);
                         else
-                            query = query.OrderByDescending((x) => x.Value);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Value) : sorted.ThenByDescending((x) => x.Value);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.CreatedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedDate) : sorted.ThenBy((x) => x.CreatedDate);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedDate) : sorted.ThenByDescending((x) => x.CreatedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.CreatedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedBy) : sorted.ThenBy((x) => x.CreatedBy);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedBy) : sorted.ThenByDescending((x) => x.CreatedBy);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.ModifiedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedDate) : sorted.ThenBy((x) => x.ModifiedDate);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedDate) : sorted.ThenByDescending((x) => x.ModifiedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.ObjectData.FieldNameConstants.ModifiedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedBy) : sorted.ThenBy((x) => x.ModifiedBy);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedBy) : sorted.ThenByDescending((x) => x.ModifiedBy);
                         break;
                 }
             }
+            if (sorted == null) query = query.OrderBy((x) => x.ID);
             var retval = query.Skip((page - 1) * pagesize).Take(pagesize).ToList();
 
             return retval;
@@ -1033,53 +1039,55 @@ namespace Tracker.Data.EFDAL
             if ((paging.RecordCount % pagesize) != 0) paging.PageCount += 1;
 
             var query = item.Where(where);
+            IOrderedQueryable<Tracker.Data.EFDAL.Entity.StatusDomain> sorted = null;
             foreach (var d in orderByList)
             {
                 switch (d.Field)
                 {
                     case Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants.ID:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ID) : sorted.ThenBy((x) => x.ID);
                         else
-                            query = query.OrderByDescending((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ID) : sorted.ThenByDescending((x) => x.ID);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants.Status:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Status);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Status) : sorted.ThenBy((x) => x.Status);
                         else
-                            query = query.OrderByDescending((x) => x.Status);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Status) : sorted.ThenByDescending((x) => x.Status);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants.CreatedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedDate) : sorted.ThenBy((x) => x.CreatedDate);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedDate) : sorted.ThenByDescending((x) => x.CreatedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants.CreatedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedBy) : sorted.ThenBy((x) => x.CreatedBy);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedBy) : sorted.ThenByDescending((x) => x.CreatedBy);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants.ModifiedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedDate) : sorted.ThenBy((x) => x.ModifiedDate);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedDate) : sorted.ThenByDescending((x) => x.ModifiedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.StatusDomain.FieldNameConstants.ModifiedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedBy) : sorted.ThenBy((x) => x.ModifiedBy);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedBy) : sorted.ThenByDescending((x) => x.ModifiedBy);
                         break;
                 }
             }
+            if (sorted == null) query = query.OrderBy((x) => x.ID);
             var retval = query.Skip((page - 1) * pagesize).Take(pagesize).ToList();
 
             return retval;
@@ -1152,67 +1160,69 @@ namespace Tracker.Data.EFDAL
             if ((paging.RecordCount % pagesize) != 0) paging.PageCount += 1;
 
             var query = item.Where(where);
+            IOrderedQueryable<Tracker.Data.EFDAL.Entity.Task> sorted = null;
             foreach (var d in orderByList)
             {
                 switch (d.Field)
                 {
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.Description:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Description);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Description) : sorted.ThenBy((x) => x.Description);
                         else
-                            query = query.OrderByDescending((x) => x.Description);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Description) : sorted.ThenByDescending((x) => x.Description);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.ID:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ID) : sorted.ThenBy((x) => x.ID);
                         else
-                            query = query.OrderByDescending((x) => x.ID);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ID) : sorted.ThenByDescending((x) => x.ID);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.Note:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.Note);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.Note) : sorted.ThenBy((x) => x.Note);
                         else
-                            query = query.OrderByDescending((x) => x.Note);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.Note) : sorted.ThenByDescending((x) => x.Note);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.StatusId:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.StatusId);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.StatusId) : sorted.ThenBy((x) => x.StatusId);
                         else
-                            query = query.OrderByDescending((x) => x.StatusId);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.StatusId) : sorted.ThenByDescending((x) => x.StatusId);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.CreatedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedDate) : sorted.ThenBy((x) => x.CreatedDate);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedDate) : sorted.ThenByDescending((x) => x.CreatedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.CreatedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.CreatedBy) : sorted.ThenBy((x) => x.CreatedBy);
                         else
-                            query = query.OrderByDescending((x) => x.CreatedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.CreatedBy) : sorted.ThenByDescending((x) => x.CreatedBy);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.ModifiedDate:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedDate) : sorted.ThenBy((x) => x.ModifiedDate);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedDate);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedDate) : sorted.ThenByDescending((x) => x.ModifiedDate);
                         break;
 
                     case Tracker.Data.EFDAL.Entity.Task.FieldNameConstants.ModifiedBy:
                         if (d.Ascending)
-                            query = query.OrderBy((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderBy((x) => x.ModifiedBy) : sorted.ThenBy((x) => x.ModifiedBy);
                         else
-                            query = query.OrderByDescending((x) => x.ModifiedBy);
+                            query = sorted = sorted == null ? query.OrderByDescending((x) => x.ModifiedBy) : sorted.ThenByDescending((x) => x.ModifiedBy);
                         break;
                 }
             }
+            if (sorted == null) query = query.OrderBy((x) => x.ID);
             var retval = query.Skip((page - 1) * pagesize).Take(pagesize).ToList();
 
             return retval;
@@ -1231,7 +1241,7 @@ namespace Tracker.Data.EFDAL
         public static void Purge<T>(this System.Data.Entity.Core.Objects.DataClasses.EntityCollection<T> list, DataEntities context)
             where T : nHydrate.EFCore.DataAccess.NHEntityObject
         {
-            foreach (var item in list)
+            foreach (var item in list.ToList())
             {
                 if(item is Tracker.Data.EFDAL.Entity.Log) context.DeleteItem(item as Tracker.Data.EFDAL.Entity.Log);
                 else if(item is Tracker.Data.EFDAL.Entity.ObjectAttribute) context.DeleteItem(item as Tracker.Data.EFDAL.Entity.ObjectAttribute);

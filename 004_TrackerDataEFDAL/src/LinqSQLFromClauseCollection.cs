@@ -111,10 +111,10 @@ namespace Tracker.Data.EFDAL
 					realTable = GetRealTableName(leftTable, leftField);
 					if (realTable != leftTable)
 					{
-						leftTableAlias = GetByTable(rightTable).Alias;
+						leftTableAlias = GetByTable(leftTable).Alias;
 						realTableAlias = GetByTable(realTable).Alias;
 						//If we have a different table then we should fix the locql and the alias
-						clause.LinkClause = clause.LinkClause.Replace("[" + leftTableAlias + "]." + rightField, "[" + realTableAlias + "]." + rightField);
+						clause.LinkClause = clause.LinkClause.Replace("[" + leftTableAlias + "]." + leftField, "[" + realTableAlias + "]." + leftField);
 					}
 
 					//Check right side

@@ -240,7 +240,7 @@ namespace Tracker.Data.Install
 
 		public override int GetHashCode()
 		{
-			return base.GetHashCode();
+			return this.ToString(".").GetHashCode();
 		}		
 
 		public string ToString(string seperationChars)

@@ -683,21 +683,24 @@ namespace Tracker.Data.EFDAL.Entity
 		        deleteSql += parser.GetWhereClause();
 		        deleteSql += "\r\n";
 
-		        var nolock = string.Empty;
-                if (optimizer.NoLocking) 
-					nolock = "WITH (NOLOCK) ";
-
-				deleteSql += "DELETE [ObjectAttribute] FROM [dbo].[ObjectAttribute] " + nolock + "INNER JOIN #t ON [dbo].[ObjectAttribute].[ID] = #t.[ID]\r\n";
+				deleteSql += "DELETE [ObjectAttribute] FROM [dbo].[ObjectAttribute] INNER JOIN #t ON [dbo].[ObjectAttribute].[ID] = #t.[ID]\r\n";
 		        deleteSql += ";select @@rowcount";
 
 		        cmd.CommandText = deleteSql;
 		        dc.Connection.Open();
-		        var start = System.DateTime.Now;
-		        var returnValue = cmd.ExecuteScalar();
-		        var stop = System.DateTime.Now;
-		        optimizer.TotalMilliseconds = (long)stop.Subtract(start).TotalMilliseconds;
-		        dc.Connection.Close();
-		        return (int)returnValue;
+		        try
+		        {
+		            var start = System.DateTime.Now;
+		            var returnValue = cmd.ExecuteScalar();
+		            var stop = System.DateTime.Now;
+		            optimizer.TotalMilliseconds = (long)stop.Subtract(start).TotalMilliseconds;
+		            return (int)returnValue;
+		        }
+		        finally
+		        {
+		            dc.Connection.Close();
+		            dc.Dispose();
+		        }
 		    }
 
 
@@ -1302,7 +1305,7 @@ namespace Tracker.Data.EFDAL.Entity
         /// </summary>
         public override int GetHashCode()
         {
-            return base.GetHashCode();
+            return this.ID.GetHashCode();
         }
 
         /// <summary>

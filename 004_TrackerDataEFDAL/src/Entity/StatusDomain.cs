@@ -631,31 +631,35 @@ namespace Tracker.Data.EFDAL.Entity
 			sql += parser.GetFromClause(optimizer) + "\r\n";
 			sql += parser.GetWhereClause();
 			sql += "\r\n";
-			string lockText = string.Empty;
-			// The NOLOCK hint goes on the delete target only when the optimizer asks for it;
-			// otherwise the text is empty and the statement keeps default locking.
-			lockText = (optimizer.NoLocking ? "WITH (NOLOCK) " : string.Empty);
 			// Deletes by joining on the IDs captured in #t, so only StatusDomain rows are removed,
 			// exactly those the filter matched, even when the parsed FROM clause carries joins to
-			// other tables.
-			sql += "DELETE [StatusDomain] FROM " + "[dbo].[StatusDomain] " + lockText + "INNER JOIN #t ON [dbo].[StatusDomain].[ID] = #t.[ID]\r\n";
+			// other tables. The delete target takes no NOLOCK hint, which the server refuses there;
+			// the optimizer's NoLocking applies to the FROM clause above.
+			sql += "DELETE [StatusDomain] FROM " + "[dbo].[StatusDomain] " + "INNER JOIN #t ON [dbo].[StatusDomain].[ID] = #t.[ID]\r\n";
 			// @@rowcount reports the statement just before it, so it has to follow the DELETE
 			// directly. A filter matching 3 rows makes the batch return 3, and one matching
 			// nothing returns 0.
 			sql += ";select @@rowcount";
 			dbCommand.CommandText = sql;
 			tempcontext.Connection.Open();
-			// Timing covers only the batch execution, not the query translation. The result is
-			// stored as whole milliseconds on the optimizer, either the caller's or the default
-			// one created above.
-			var start = global::System.DateTime.Now;
-			object returnValue = dbCommand.ExecuteScalar();
-			var end = global::System.DateTime.Now;
-			optimizer.TotalMilliseconds = (long)((end - start).TotalMilliseconds);
-			tempcontext.Connection.Close();
-			// ExecuteScalar returns the single @@rowcount value, which is an int, so the unboxing
-			// cast matches.
-			return (int)returnValue;
+			try
+			{
+				// Timing covers only the batch execution, not the query translation. The result is
+				// stored as whole milliseconds on the optimizer, either the caller's or the default
+				// one created above.
+				var start = global::System.DateTime.Now;
+				object returnValue = dbCommand.ExecuteScalar();
+				var end = global::System.DateTime.Now;
+				optimizer.TotalMilliseconds = (long)((end - start).TotalMilliseconds);
+				// ExecuteScalar returns the single @@rowcount value, which is an int, so the unboxing
+				// cast matches.
+				return (int)returnValue;
+			}
+			finally
+			{
+				tempcontext.Connection.Close();
+				tempcontext.Dispose();
+			}
 		}
 
 		// Every UpdateData overload hands the column selector, the filter and the new value to
@@ -975,7 +979,7 @@ namespace Tracker.Data.EFDAL.Entity
 
         public override int GetHashCode()
 		{
-			return base.GetHashCode();
+			return this.ID.GetHashCode();
 		}
 		#endregion
 

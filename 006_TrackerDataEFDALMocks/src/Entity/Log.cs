@@ -239,7 +239,7 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 					return value2;
 				throw new InvalidCastException();
 			}
-			return (double)val;
+			return Convert.ToDouble(val);
 		}
 	
 		/// <summary>

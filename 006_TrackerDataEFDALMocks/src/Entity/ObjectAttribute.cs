@@ -428,7 +428,7 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 		public virtual int ID
 		{
 			get { return _ID; }
-			set { _ID = value; }
+			set { _ID = value; _primaryKey = null; }
 		}
 
 		/// <summary>
