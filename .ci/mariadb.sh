@@ -4,9 +4,12 @@
 set -e
 if ! mariadb-admin ping >/dev/null 2>&1; then
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
+  # a server that was killed leaves its pid file, and mysqld_safe then refuses to start
+  rm -f /run/mysqld/mysqld.pid /run/mysqld/mysqld.sock
   setsid mysqld_safe --user=mysql --bind-address=127.0.0.1 --port=3306 --skip-name-resolve \
-    --old-mode=UTF8_IS_UTF8MB3,NO_NULL_COLLATION_IDS >/dev/null 2>&1 < /dev/null &
-  for i in $(seq 1 60); do mariadb-admin ping >/dev/null 2>&1 && break; sleep 1; done
+    --old-mode=UTF8_IS_UTF8MB3,NO_NULL_COLLATION_IDS --log-error=/tmp/mariadb.err >/dev/null 2>&1 < /dev/null &
+  for i in $(seq 1 120); do mariadb-admin ping >/dev/null 2>&1 && break; sleep 1; done
+  mariadb-admin ping >/dev/null 2>&1 || { tail -n 30 /tmp/mariadb.err; exit 1; }
 fi
 mariadb -uroot <<'SQL'
 SET GLOBAL old_mode='UTF8_IS_UTF8MB3,NO_NULL_COLLATION_IDS';
