@@ -23,7 +23,7 @@ namespace Tracker.Components.Dialog
         /// </summary>
         private DatabaseService database = DatabaseService.Source;
         /// <summary>
-        /// Holds the current selection. -1 in any ID means "nothing chosen", and ProcessSomething
+        /// Holds the current selection. -1 in any ID means "nothing chosen", and OnClickAdd
         /// rejects the save on that value. OnInitialized and the clear branches of the select
         /// handlers keep -1 as the sentinel.
         /// </summary>
@@ -131,7 +131,7 @@ namespace Tracker.Components.Dialog
             builder.AddComponentParameter(15, "AdornmentText", CodePatternMask(taskArticle));
             builder.AddComponentParameter(16, "AdornmentColor", Color.Info);
             builder.AddComponentParameter(17, "Immediate", true);
-            // The inline length limits (20..75) match the ones enforced in ProcessSomething.
+            // The inline length limits (20..75) match the ones enforced in OnClickAdd.
             // Change both together.
             builder.AddComponentParameter(18, "Validation", new Func<string, IEnumerable<string>>(MinMaxCharactersName));
             builder.AddComponentParameter(19, "Label", "Название рабочей задачи");
@@ -145,7 +145,7 @@ namespace Tracker.Components.Dialog
             builder.AddComponentParameter(25, "Counter", (int?)500);
             builder.AddComponentParameter(26, "HelperTextOnFocus", true);
             builder.AddComponentParameter(27, "Immediate", true);
-            // The inline length limits (100..500) match the check in ProcessSomething. Change both
+            // The inline length limits (100..500) match the check in OnClickAdd. Change both
             // together.
             builder.AddComponentParameter(28, "Validation", new Func<string, IEnumerable<string>>(MinMaxCharactersDescript));
             builder.AddComponentParameter(29, "Label", "Описание рабочей задачи");
@@ -289,7 +289,7 @@ namespace Tracker.Components.Dialog
             builder.AddMarkupContent(0, "<br>");
             builder.OpenComponent<MudButton>(1);
             builder.AddComponentParameter(2, "Class", "justify-end align-end");
-            builder.AddComponentParameter(3, "OnClick", EventCallback.Factory.Create<MouseEventArgs>(this, ProcessSomething));
+            builder.AddComponentParameter(3, "OnClick", EventCallback.Factory.Create<MouseEventArgs>(this, OnClickAdd));
             // The button is disabled while a save is in progress. This keeps double clicks from
             // writing the same task twice.
             builder.AddComponentParameter(4, "Disabled", isAddButtonDisable);
@@ -326,7 +326,7 @@ namespace Tracker.Components.Dialog
         /// Checks run in a fixed order and only the first failure is reported. On success the task
         /// is saved, the data is reloaded, and a new code is suggested for the same node task.
         /// </summary>
-        private async Task ProcessSomething()
+        private async Task OnClickAdd()
         {
 
             // Clearing first means only the message from this click is visible.

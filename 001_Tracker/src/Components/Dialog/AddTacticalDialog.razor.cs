@@ -116,7 +116,7 @@ public class AddTacticalDialog : ComponentBase
                     cell.AddComponentParameter(51, "Color", Color.Primary);
                     cell.AddComponentParameter(52, "Rounded", true);
                     // Date and DateChanged are a two-way binding to the date field, which
-                    // ProcessSomething checks.
+                    // OnClickAdd checks.
                     cell.AddComponentParameter(53, "Date", date);
                     cell.AddComponentParameter(54, "DateChanged",
                         EventCallback.Factory.Create<DateTime?>(this, value => { date = value; }));
@@ -193,7 +193,7 @@ public class AddTacticalDialog : ComponentBase
                 paper.OpenComponent<MudButton>(101);
                 paper.AddComponentParameter(102, "Class", "justify-end align-end");
                 paper.AddComponentParameter(103, "OnClick",
-                    EventCallback.Factory.Create<MouseEventArgs>(this, ProcessSomething));
+                    EventCallback.Factory.Create<MouseEventArgs>(this, OnClickAdd));
                 // This disables the button while a write is running, so a second click cannot save
                 // the same goal twice.
                 paper.AddComponentParameter(104, "Disabled", isAddButtonDisable);
@@ -235,7 +235,7 @@ public class AddTacticalDialog : ComponentBase
         builder.CloseComponent();
     }
 
-    private async Task ProcessSomething()
+    private async Task OnClickAdd()
     {
         Snackbar.Clear();
         Snackbar.Configuration.PositionClass = Defaults.Classes.Position.TopCenter;
