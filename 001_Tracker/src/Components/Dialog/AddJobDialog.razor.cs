@@ -53,7 +53,7 @@ namespace Tracker.Components.Dialog
         /// -1 until a progress type is picked. Then 0 means percentage and 1 means count. Only 1
         /// shows the quantity field.
         /// </summary>
-        private int quantityTaskChecked = -1;
+        private int progressType = -1;
         /// <summary>
         /// OnInitialized sets this to 1. That way the "quantity is zero" check only fails when the
         /// user enters 0 in the count field. With percentage progress the field is hidden and the
@@ -250,7 +250,7 @@ namespace Tracker.Components.Dialog
 
                 // Only count-based progress (type 1) asks for a number. Percentage progress uses a
                 // fixed maximum of 100 when the task is saved.
-                if (quantityTaskChecked == 1)
+                if (progressType == 1)
                 {
                     stack.OpenComponent<MudNumericField<int>>(1);
                     stack.AddComponentParameter(2, "Immediate", true);
@@ -359,7 +359,7 @@ namespace Tracker.Components.Dialog
             {
                 Snackbar.Add("Выберите приоритет!", Severity.Error);
             }
-            else if (quantityTaskChecked == -1)
+            else if (progressType == -1)
             {
                 Snackbar.Add("Выберите тип прогресса!", Severity.Error);
             }
@@ -398,7 +398,7 @@ namespace Tracker.Components.Dialog
                     NodalTask = selestBarData.nodalTaskID,
                     Priority = priorityTask,
                     Progress = 0,
-                    ProgressType = quantityTaskChecked,
+                    ProgressType = progressType,
                 };
 
                 if (taskArticle.Length == 6)
@@ -415,7 +415,7 @@ namespace Tracker.Components.Dialog
                     }
                 }
 
-                if(quantityTaskChecked == 0)
+                if(progressType == 0)
                 {
                     // Percentage progress always runs to 100. Count progress runs to the number
                     // the user entered.
@@ -782,11 +782,11 @@ namespace Tracker.Components.Dialog
                 // place.
                 if (selected.ID == 0)
                 {
-                    quantityTaskChecked = 0;
+                    progressType = 0;
                 }
                 if (selected.ID == 1)
                 {
-                    quantityTaskChecked = 1;
+                    progressType = 1;
                 }
             }
         }
@@ -800,11 +800,11 @@ namespace Tracker.Components.Dialog
 
             // A slot is -1 when the serial is free. Otherwise it holds the serial in use. Codes of
             // 100 or more are ignored, and duplicates simply mark the same slot.
-            int[] count = new int[100];
+            int[] jobCodes = new int[100];
 
-            for (int i = 0; i < count.Length; i++)
+            for (int i = 0; i < jobCodes.Length; i++)
             {
-                count[i] = -1;
+                jobCodes[i] = -1;
             }
 
             if (database.jobTask.data != null)
@@ -814,9 +814,9 @@ namespace Tracker.Components.Dialog
 
                     if (obj.NodalTask == selestBarData.nodalTaskID)
                     {
-                        if (obj.Code < count.Length)
+                        if (obj.Code < jobCodes.Length)
                         {
-                            count[obj.Code] = obj.Code;
+                            jobCodes[obj.Code] = obj.Code;
                         }
                     }
                 }
@@ -831,9 +831,9 @@ namespace Tracker.Components.Dialog
                     if (obj.ID == selestBarData.nodalTaskID)
                     {
 
-                        for (int i = 0; i < count.Length; i++)
+                        for (int i = 0; i < jobCodes.Length; i++)
                         {
-                            if (count[i] == -1)
+                            if (jobCodes[i] == -1)
                             {
                                 if (i == 0)
                                 {

@@ -426,9 +426,9 @@ public class AddTacticalDialog : ComponentBase
 
         if (database.subAspects.data != null)
         {
-            foreach (var article in database.subAspects.data)
+            foreach (var subAspect in database.subAspects.data)
             {
-                if (article.ID == selestBarData.subAspectsID)
+                if (subAspect.ID == selestBarData.subAspectsID)
                 {
                     // A code proposed for the sub-aspect chosen before is dropped first, keeping
                     // only the aspect digit.
@@ -444,11 +444,11 @@ public class AddTacticalDialog : ComponentBase
                             {
                                 // This gives the same text as the line below when i is 0, so "12"
                                 // becomes "120".
-                                taskArticle = article.Article + "0";
+                                taskArticle = subAspect.Article + "0";
                                 break;
                             }
 
-                            taskArticle = article.Article + i;
+                            taskArticle = subAspect.Article + i;
                             break;
                         }
                     }

@@ -16,7 +16,7 @@ namespace Tracker.Components.Dialog
 		/// </summary>
 		public async Task Delete()
 		{
-			if (isDeleteButtonText.Equals("Востановить РЗ будет невозможно, удалить?"))
+			if (deleteButtonText.Equals("Востановить РЗ будет невозможно, удалить?"))
 			{
 				_deleteProcessing = true;
 				await database.jobTask.DeleteAsync(ID);
@@ -28,7 +28,7 @@ namespace Tracker.Components.Dialog
 				MudDialog.Close(DialogResult.Ok(true));
 			}
 			// Runs after a delete as well; the dialog is closing by then.
-			isDeleteButtonText = "Востановить РЗ будет невозможно, удалить?";
+			deleteButtonText = "Востановить РЗ будет невозможно, удалить?";
 		}
 		void Cancel() => MudDialog.Cancel();
 		[CascadingParameter]
@@ -36,7 +36,7 @@ namespace Tracker.Components.Dialog
 		[Parameter]
 		public string Name { get; set; } = "";
 		Database.DatabaseService database = Database.DatabaseService.Source;
-		string isDeleteButtonText = "Удалить";
+		string deleteButtonText = "Удалить";
 		private bool _deleteProcessing;
 		[Inject]
 		private ISnackbar Snackbar { get; set; }

@@ -15,7 +15,7 @@ namespace Tracker.Components.Dialog
 		public async Task Delete()
 		{
 			// Same two-click scheme as the job dialog, keyed on its own warning text.
-			if (isDeleteButtonText.Equals("Востановить УЗ будет невозможно, удалить?"))
+			if (deleteButtonText.Equals("Востановить УЗ будет невозможно, удалить?"))
 			{
 				_deleteProcessing = true;
 				await database.nodalTask.DeleteAsync(ID);
@@ -26,7 +26,7 @@ namespace Tracker.Components.Dialog
 				Snackbar.Add("Узловая задача удалена", Severity.Info);
 				MudDialog.Close(DialogResult.Ok(true));
 			}
-			isDeleteButtonText = "Востановить УЗ будет невозможно, удалить?";
+			deleteButtonText = "Востановить УЗ будет невозможно, удалить?";
 		}
 		void Cancel() => MudDialog.Cancel();
 		[CascadingParameter]
@@ -34,7 +34,7 @@ namespace Tracker.Components.Dialog
 		[Parameter]
 		public string Name { get; set; } = "";
 		Database.DatabaseService database = Database.DatabaseService.Source;
-		string isDeleteButtonText = "Удалить";
+		string deleteButtonText = "Удалить";
 		private int countJobTask = 0;
 		private bool isDeleteButtonDisable = false;
 		private bool _deleteProcessing;
@@ -48,7 +48,7 @@ namespace Tracker.Components.Dialog
 			int aspect = 0;
 			int subAspect = 0;
 			int tactical = 0;
-			int code = 0;
+			int nodalId = 0;
 			// Keys stay 0 when no nodal task has this ID, so only jobs with all four keys at 0
 			// would be counted.
 			if (database.nodalTask.data != null)
@@ -60,7 +60,7 @@ namespace Tracker.Components.Dialog
 						aspect = nodal.Aspect;
 						subAspect = nodal.SubAspect;
 						tactical = nodal.TacticalTask;
-						code = nodal.ID;
+						nodalId = nodal.ID;
 					}
 				}
 			}
@@ -70,7 +70,7 @@ namespace Tracker.Components.Dialog
 				{
 					// A job belongs to the nodal task when aspect, sub-aspect, tactical task and
 					// the nodal task's ID (AddJobDialog stores it in NodalTask) all match.
-					if (job.Aspect == aspect && job.SubAspect == subAspect && job.TacticalTask == tactical && job.NodalTask == code)
+					if (job.Aspect == aspect && job.SubAspect == subAspect && job.TacticalTask == tactical && job.NodalTask == nodalId)
 					{
 						countJobTask++;
 						isDeleteButtonDisable = true;

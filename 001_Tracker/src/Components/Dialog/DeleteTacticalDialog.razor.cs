@@ -25,7 +25,7 @@ namespace Tracker.Components.Dialog
         /// shows the count instead.
         /// </summary>
         int countNodaltask = 0;                    //Check for nodalTask to delete tacticaltask;
-        string isDeleteButtonText = "Удалить";
+        string deleteButtonText = "Удалить";
         bool isDeleteButtonDisable = false;
         bool _deleteProcessing = false;
 
@@ -97,12 +97,12 @@ namespace Tracker.Components.Dialog
                         text.CloseComponent();
                         text.OpenComponent<MudText>(40);
                         text.AddAttribute(41, "Class", "ms-2");
-                        text.AddAttribute(42, "ChildContent", (RenderFragment)(label => label.AddContent(43, isDeleteButtonText)));
+                        text.AddAttribute(42, "ChildContent", (RenderFragment)(label => label.AddContent(43, deleteButtonText)));
                         text.CloseComponent();
                     }
                     else
                     {
-                        text.AddContent(44, isDeleteButtonText);
+                        text.AddContent(44, deleteButtonText);
                     }
                 }));
                 actions.CloseComponent();
@@ -118,7 +118,7 @@ namespace Tracker.Components.Dialog
         {
             // The comparison string must stay identical to the one assigned below, otherwise the
             // second click never deletes.
-            if (isDeleteButtonText.Equals("Востановить ТЦ будет невозможно, удалить?"))
+            if (deleteButtonText.Equals("Востановить ТЦ будет невозможно, удалить?"))
             {
                 _deleteProcessing = true;
                 await database.tacticalTask.DeleteAsync(ID);
@@ -133,7 +133,7 @@ namespace Tracker.Components.Dialog
                 MudDialog.Close(DialogResult.Ok(true));
             }
             // Runs after a successful delete too, but the dialog is already closed by then.
-            isDeleteButtonText = "Востановить ТЦ будет невозможно, удалить?";
+            deleteButtonText = "Востановить ТЦ будет невозможно, удалить?";
         }
         void Cancel() => MudDialog.Cancel();
         /// <summary>
@@ -144,7 +144,7 @@ namespace Tracker.Components.Dialog
         {
             // If no goal matches ID, all three stay 0 and any nodal task with aspect 0, subaspect
             // 0 and goal 0 is counted.
-            int _aspectID = 0, _subaspectID = 0, _tacktCode = 0;
+            int _aspectID = 0, _subaspectID = 0, _tacticalID = 0;
 
             if (database.tacticalTask.data != null)
             {
@@ -154,7 +154,7 @@ namespace Tracker.Components.Dialog
                     {
                         _aspectID = itm.Aspect;
                         _subaspectID = itm.SubAspect;
-                        _tacktCode = itm.ID;
+                        _tacticalID = itm.ID;
                     }
                 }
             }
@@ -165,7 +165,7 @@ namespace Tracker.Components.Dialog
                 {
                     // Nodal tasks reference a goal by its ID (AddNodalDialog stores it in
                     // TacticalTask).
-                    if (itm.Aspect == _aspectID && itm.SubAspect == _subaspectID && itm.TacticalTask == _tacktCode)
+                    if (itm.Aspect == _aspectID && itm.SubAspect == _subaspectID && itm.TacticalTask == _tacticalID)
                     {
                         countNodaltask++;
                         isDeleteButtonDisable = true;
