@@ -24,7 +24,7 @@ public partial class FilterBar : ComponentBase
     private List<FilterBarItemModel> nodalComboxItems { get; set; } = new();
     private MudSelect<FilterBarItemModel> mudSelect_Aspects = new();
     private MudSelect<FilterBarItemModel> mudSelect_subAspects = new();
-    private MudSelect<FilterBarItemModel> mudSelect_tactiacl = new();
+    private MudSelect<FilterBarItemModel> mudSelect_tactical = new();
     private MudSelect<FilterBarItemModel> mudSelect_nodal = new();
 
 
@@ -68,7 +68,7 @@ public partial class FilterBar : ComponentBase
         // narrowed lists; each reset runs that level's handler, which refills the lists below it,
         // so the lists are emptied after the resets.
         mudSelect_subAspects.ResetAsync();
-        mudSelect_tactiacl.ResetAsync();
+        mudSelect_tactical.ResetAsync();
         mudSelect_nodal.ResetAsync();
         subAspectsComboxItems.Clear();
         tacticalComboxItems.Clear();
@@ -137,7 +137,7 @@ public partial class FilterBar : ComponentBase
     /// </summary>
     private void OnClickSubAspectValue(FilterBarItemModel selected)
     {
-         mudSelect_tactiacl.ResetAsync();
+         mudSelect_tactical.ResetAsync();
          mudSelect_nodal.ResetAsync();
         tacticalComboxItems.Clear();
         nodalComboxItems.Clear();

@@ -7,7 +7,7 @@ namespace Tracker.Components
 {
     public class FilterTag : ComponentBase
     {
-        private bool filter = true;
+        private bool checkMark = true;
         /// <summary>
         /// Holds the value of the selected chip passed to the parent.
         /// </summary>
@@ -29,7 +29,7 @@ namespace Tracker.Components
             builder.AddAttribute(1, "class", "d-flex flex-column align-left");
             builder.AddMarkupContent(2, "<br>\r\n    ");
             builder.OpenComponent<MudChipSet<string>>(3);
-            builder.AddAttribute(4, "CheckMark", filter);
+            builder.AddAttribute(4, "CheckMark", checkMark);
             builder.AddAttribute(5, "SelectionMode", SelectionMode.ToggleSelection);
             // The click handler sends whatever value is stored in selected when the click event
             // reaches this wrapper, so the parent gets the value last reported through

@@ -57,7 +57,7 @@ namespace Tracker.Components
             builder.OpenComponent<FilterBar>(0);
             // The parameter names must match the names declared on FilterBar exactly, including
             // their spelling, or the value is not bound.
-            builder.AddComponentParameter(1, "SelestedCallback", EventCallback.Factory.Create<FilterBarModel>(this, FilterBarCalcback));
+            builder.AddComponentParameter(1, "SelestedCallback", EventCallback.Factory.Create<FilterBarModel>(this, FilterBarCallback));
             builder.AddComponentParameter(2, "SelestedBarData", filterBarData);
             // The captured reference is what UpdateTable and OnInitializedAsync use to call Update
             // on the filter bar. It is filled only after the first render.
@@ -71,7 +71,7 @@ namespace Tracker.Components
             builder.AddAttribute(8, "ChildContent", (RenderFragment)(stackBuilder =>
             {
                 stackBuilder.OpenComponent<FilterTag>(9);
-                stackBuilder.AddComponentParameter(10, "TagFilterCallback", EventCallback.Factory.Create<string?>(this, FilterTagCalcback));
+                stackBuilder.AddComponentParameter(10, "TagFilterCallback", EventCallback.Factory.Create<string?>(this, FilterTagCallback));
                 stackBuilder.CloseComponent();
 
                 stackBuilder.OpenElement(11, "div");
@@ -145,7 +145,7 @@ namespace Tracker.Components
         /// to the bar, so the new selection is already in it and only the current level needs
         /// rebuilding.
         /// </summary>
-        private void FilterBarCalcback()
+        private void FilterBarCallback()
         {
             if (filterTag.Equals("2"))
             {
@@ -161,7 +161,7 @@ namespace Tracker.Components
             }
         }
 
-        private void FilterTagCalcback(string? selested)
+        private void FilterTagCallback(string? selested)
         {
             if (selested is not null)
             {
@@ -208,26 +208,26 @@ namespace Tracker.Components
         private double NodalTaskProgress(int nodalID)
         {
             int cnt = 0;
-            double temp = 0, result = 0;
+            double percentSum = 0, result = 0;
             if (database.jobTask.data != null)
             {
-                foreach (var nt in database.jobTask.data)
+                foreach (var job in database.jobTask.data)
                 {
-                    if (nt.NodalTask == nodalID)
+                    if (job.NodalTask == nodalID)
                     {
                         cnt++;
                         // Each job contributes its own share in percent, so jobs with large
                         // ProgressMax weigh no more than small ones. A ProgressMax of zero gives
                         // NaN or infinity here rather than an exception, since the division is
                         // done in double; the check below turns either into 0.
-                        temp += ((double)nt.Progress / (double)nt.ProgressMax) * 100;
+                        percentSum += ((double)job.Progress / (double)job.ProgressMax) * 100;
                     }
                 }
             }
-            // Average of the child job percentages, e.g. two jobs at 50% and 100% give temp 150,
+            // Average of the child job percentages, e.g. two jobs at 50% and 100% give percentSum 150,
             // cnt 2, result (150 / 200) * 100 = 75. With no matching jobs cnt is 0 and 0/0 is NaN,
             // which the check below turns into 0.
-            result = (temp / (cnt * 100)) * 100;
+            result = (percentSum / (cnt * 100)) * 100;
             result = Math.Round(result, 2);
 
             // An infinite value from a child with ProgressMax zero is caught too.
@@ -251,15 +251,15 @@ namespace Tracker.Components
             {
                 if (database.jobTask.data != null)
                 {
-                    foreach (var nt in database.jobTask.data)
+                    foreach (var job in database.jobTask.data)
                     {
-                        if (filterBarData.nodalTaskID == nt.NodalTask)
+                        if (filterBarData.nodalTaskID == job.NodalTask)
                         {
                             // Progress shown in percent with two decimals, e.g. Progress 3 of
                             // ProgressMax 8 gives 37.5.
-                            double m = ((double)nt.Progress / (double)nt.ProgressMax) * 100;
-                            m = Math.Round(m, 2);
-                            tableJobData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate, m));
+                            double progress = ((double)job.Progress / (double)job.ProgressMax) * 100;
+                            progress = Math.Round(progress, 2);
+                            tableJobData.Add(new(job.ID, job.Article, job.Name, job.Description, job.StopDate, progress));
                         }
                     }
                 }
@@ -268,13 +268,13 @@ namespace Tracker.Components
             {
                 if (database.jobTask.data != null)
                 {
-                    foreach (var nt in database.jobTask.data)
+                    foreach (var job in database.jobTask.data)
                     {
-                        if (filterBarData.tacticTargetID == nt.TacticalTask)
+                        if (filterBarData.tacticTargetID == job.TacticalTask)
                         {
-                            double m = ((double)nt.Progress / (double)nt.ProgressMax) * 100;
-                            m = Math.Round(m, 2);
-                            tableJobData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate, m));
+                            double progress = ((double)job.Progress / (double)job.ProgressMax) * 100;
+                            progress = Math.Round(progress, 2);
+                            tableJobData.Add(new(job.ID, job.Article, job.Name, job.Description, job.StopDate, progress));
                         }
                     }
                 }
@@ -283,13 +283,13 @@ namespace Tracker.Components
             {
                 if (database.jobTask.data != null)
                 {
-                    foreach (var nt in database.jobTask.data)
+                    foreach (var job in database.jobTask.data)
                     {
-                        if (filterBarData.subAspectsID == nt.SubAspect)
+                        if (filterBarData.subAspectsID == job.SubAspect)
                         {
-                            double m = ((double)nt.Progress / (double)nt.ProgressMax) * 100;
-                            m = Math.Round(m, 2);
-                            tableJobData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate, m));
+                            double progress = ((double)job.Progress / (double)job.ProgressMax) * 100;
+                            progress = Math.Round(progress, 2);
+                            tableJobData.Add(new(job.ID, job.Article, job.Name, job.Description, job.StopDate, progress));
                         }
                     }
                 }
@@ -298,13 +298,13 @@ namespace Tracker.Components
             {
                 if (database.jobTask.data != null)
                 {
-                    foreach (var nt in database.jobTask.data)
+                    foreach (var job in database.jobTask.data)
                     {
-                        if (filterBarData.aspectsID == nt.Aspect)
+                        if (filterBarData.aspectsID == job.Aspect)
                         {
-                            double m = ((double)nt.Progress / (double)nt.ProgressMax) * 100;
-                            m = Math.Round(m, 2);
-                            tableJobData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate, m));
+                            double progress = ((double)job.Progress / (double)job.ProgressMax) * 100;
+                            progress = Math.Round(progress, 2);
+                            tableJobData.Add(new(job.ID, job.Article, job.Name, job.Description, job.StopDate, progress));
                         }
                     }
                 }
@@ -313,11 +313,11 @@ namespace Tracker.Components
             {
                 if (database.jobTask.data != null)
                 {
-                    foreach (var nt in database.jobTask.data)
+                    foreach (var job in database.jobTask.data)
                     {
-                        double m = ((double)nt.Progress / (double)nt.ProgressMax) * 100;
-                        m = Math.Round(m, 2);
-                        tableJobData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate, m));
+                        double progress = ((double)job.Progress / (double)job.ProgressMax) * 100;
+                        progress = Math.Round(progress, 2);
+                        tableJobData.Add(new(job.ID, job.Article, job.Name, job.Description, job.StopDate, progress));
                     }
                 }
             }
@@ -414,11 +414,11 @@ namespace Tracker.Components
             {
                 if (database.tacticalTask.data != null)
                 {
-                    foreach (var nt in database.tacticalTask.data)
+                    foreach (var tactical in database.tacticalTask.data)
                     {
-                        if (filterBarData.tacticTargetID == nt.ID)
+                        if (filterBarData.tacticTargetID == tactical.ID)
                         {
-                            tableTacticalData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate));
+                            tableTacticalData.Add(new(tactical.ID, tactical.Article, tactical.Name, tactical.Description, tactical.StopDate));
                         }
                     }
                 }
@@ -427,11 +427,11 @@ namespace Tracker.Components
             {
                 if (database.tacticalTask.data != null)
                 {
-                    foreach (var nt in database.tacticalTask.data)
+                    foreach (var tactical in database.tacticalTask.data)
                     {
-                        if (filterBarData.subAspectsID == nt.SubAspect)
+                        if (filterBarData.subAspectsID == tactical.SubAspect)
                         {
-                            tableTacticalData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate));
+                            tableTacticalData.Add(new(tactical.ID, tactical.Article, tactical.Name, tactical.Description, tactical.StopDate));
                         }
                     }
                 }
@@ -440,11 +440,11 @@ namespace Tracker.Components
             {
                 if (database.tacticalTask.data != null)
                 {
-                    foreach (var nt in database.tacticalTask.data)
+                    foreach (var tactical in database.tacticalTask.data)
                     {
-                        if (filterBarData.aspectsID == nt.Aspect)
+                        if (filterBarData.aspectsID == tactical.Aspect)
                         {
-                            tableTacticalData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate));
+                            tableTacticalData.Add(new(tactical.ID, tactical.Article, tactical.Name, tactical.Description, tactical.StopDate));
                         }
                     }
                 }
@@ -453,9 +453,9 @@ namespace Tracker.Components
             {
                 if (database.tacticalTask.data != null)
                 {
-                    foreach (var nt in database.tacticalTask.data)
+                    foreach (var tactical in database.tacticalTask.data)
                     {
-                        tableTacticalData.Add(new(nt.ID, nt.Article, nt.Name, nt.Description, nt.StopDate));
+                        tableTacticalData.Add(new(tactical.ID, tactical.Article, tactical.Name, tactical.Description, tactical.StopDate));
                     }
                 }
             }
@@ -472,7 +472,7 @@ namespace Tracker.Components
             DialogOptions dialogOptions = new() { CloseButton = true, MaxWidth = MaxWidth.ExtraExtraLarge, FullWidth = true };
             // Waits until the dialog closes; the result is not inspected, so the table is
             // refreshed whether the dialog was confirmed or cancelled.
-            var dialog = await DialogService.Show<Dialog.AddTaskDialog>("ДОБАВЛЕНИЕ ЦЕЛИ/ЗАДАЧИ", dialogOptions).Result;
+            await DialogService.Show<Dialog.AddTaskDialog>("ДОБАВЛЕНИЕ ЦЕЛИ/ЗАДАЧИ", dialogOptions).Result;
 
             await UpdateTable();
         }
