@@ -16,9 +16,6 @@ namespace Tracker.Components
     /// </summary>
     public class Table : ComponentBase
     {
-        private const string UpdateIcon = "<g><rect fill=\"none\" height=\"24\" width=\"24\" x=\"0\"/></g><g><g><g><path d=\"M21,10.12h-6.78l2.74-2.82c-2.73-2.7-7.15-2.8-9.88-0.1c-2.73,2.71-2.73,7.08,0,9.79s7.15,2.71,9.88,0 C18.32,15.65,19,14.08,19,12.1h2c0,1.98-0.88,4.55-2.64,6.29c-3.51,3.48-9.21,3.48-12.72,0c-3.5-3.47-3.53-9.11-0.02-12.58 s9.14-3.47,12.65,0L21,3V10.12z M12.5,8v4.25l3.5,2.08l-0.72,1.21L11,13V8H12.5z\"/></g></g></g>";
-        private const string AddIcon = "<path d=\"M0 0h24v24H0z\" fill=\"none\"/><path d=\"M19 13h-6v6h-2v-6H5v-2h6V5h2v6h6v2z\"/>";
-
         [Inject] private IDialogService DialogService { get; set; }
 
         private DatabaseService database = DatabaseService.Source;
@@ -89,7 +86,7 @@ namespace Tracker.Components
                     buttonsBuilder.AddComponentParameter(19, "Disabled", isTableLoading);
                     buttonsBuilder.AddComponentParameter(20, "Variant", Variant.Filled);
                     buttonsBuilder.AddComponentParameter(21, "OnClick", EventCallback.Factory.Create<MouseEventArgs>(this, UpdateTable));
-                    buttonsBuilder.AddComponentParameter(22, "StartIcon", UpdateIcon);
+                    buttonsBuilder.AddComponentParameter(22, "StartIcon", Icons.Material.Filled.Update);
                     buttonsBuilder.AddComponentParameter(23, "Size", Size.Small);
                     buttonsBuilder.AddComponentParameter(24, "Color", Color.Primary);
                     buttonsBuilder.AddAttribute(25, "ChildContent", (RenderFragment)(contentBuilder => contentBuilder.AddContent(26, updateButtonText)));
@@ -99,7 +96,7 @@ namespace Tracker.Components
                     buttonsBuilder.AddComponentParameter(28, "Disabled", isTableLoading);
                     buttonsBuilder.AddComponentParameter(29, "Variant", Variant.Filled);
                     buttonsBuilder.AddComponentParameter(30, "OnClick", EventCallback.Factory.Create<MouseEventArgs>(this, AddDatabaseItem));
-                    buttonsBuilder.AddComponentParameter(31, "StartIcon", AddIcon);
+                    buttonsBuilder.AddComponentParameter(31, "StartIcon", Icons.Material.Filled.Add);
                     buttonsBuilder.AddComponentParameter(32, "Size", Size.Small);
                     buttonsBuilder.AddComponentParameter(33, "Color", Color.Primary);
                     buttonsBuilder.AddAttribute(34, "ChildContent", (RenderFragment)(contentBuilder => contentBuilder.AddContent(35, addRowButtonText)));

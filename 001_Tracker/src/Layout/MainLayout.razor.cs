@@ -10,12 +10,6 @@ namespace Tracker.Layout
     /// </summary>
     public class MainLayout : LayoutComponentBase
     {
-        /// <summary>
-        /// Raw SVG path markup passed as the icon; MudBlazor icon parameters take SVG content
-        /// strings, not icon names.
-        /// </summary>
-        private const string LogoutIcon = "<path d=\"M0 0h24v24H0z\" fill=\"none\"/><path d=\"M17 7l-1.41 1.41L18.17 11H8v2h10.17l-2.58 2.58L17 17l5-5zM4 5h8V3H4c-1.1 0-2 .9-2 2v14c0 1.1.9 2 2 2h8v-2H4V5z\"/>";
-
         protected override void BuildRenderTree(RenderTreeBuilder builder)
         {
             // Theme, dialog, snackbar and popover providers must be rendered once in the frame so MudBlazor
@@ -62,7 +56,7 @@ namespace Tracker.Layout
                     appBar.AddAttribute(21, "ChildContent", (RenderFragment)(tooltip =>
                     {
                         tooltip.OpenComponent<MudIconButton>(22);
-                        tooltip.AddComponentParameter(23, "Icon", LogoutIcon);
+                        tooltip.AddComponentParameter(23, "Icon", Icons.Material.Filled.Logout);
                         tooltip.AddComponentParameter(24, "Color", Color.Dark);
                         // Sign-out only navigates to the start page; no session state is cleared
                         // here.
