@@ -16,14 +16,14 @@ namespace Tracker.ViewModels
         /// <summary>
         /// Strings are taken as passed and may be null.
         /// </summary>
-        public TableNodalModel(int _taskID, string _taskNum, string _name, string _desc, DateTime _endDate, double _progrss)
+        public TableNodalModel(int _taskID, string _taskNum, string _name, string _desc, DateTime _endDate, double _progress)
         {
             TaskID = _taskID;
             Article = _taskNum;
             Name = _name;
             Description = _desc;
             DateEnd = _endDate;
-            Progress = _progrss;
+            Progress = _progress;
         }
     }
 }

@@ -19,8 +19,7 @@ namespace Tracker.Database.Service
         {
             // If the response body is JSON null, data becomes null, which is why readers check for
             // null.
-            var response = await _http.GetFromJsonAsync<List<Aspects>>($"/api/Aspects");
-            data = response;
+            data = await _http.GetFromJsonAsync<List<Aspects>>($"/api/Aspects");
         }
         public async Task CreateAsync(Aspects newItem)
         {

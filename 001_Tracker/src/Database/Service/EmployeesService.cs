@@ -18,8 +18,7 @@ namespace Tracker.Database.Service
         public async Task GetAsync()
         {
             // A JSON null body leaves data null.
-            var response = await _http.GetFromJsonAsync<List<Employees>>($"/api/Employees");
-            data = response;
+            data = await _http.GetFromJsonAsync<List<Employees>>($"/api/Employees");
         }
         public async Task CreateAsync(Employees newItem)
         {

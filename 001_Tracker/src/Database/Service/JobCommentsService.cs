@@ -19,8 +19,7 @@ namespace Tracker.Database.Service
         public async Task GetAsync()
         {
             // A JSON null body leaves data null, which the history dialog guards against.
-            var response = await _http.GetFromJsonAsync<List<JobComments>>($"/api/JobComments");
-            data = response;
+            data = await _http.GetFromJsonAsync<List<JobComments>>($"/api/JobComments");
         }
         public async Task CreateAsync(JobComments newItem)
         {

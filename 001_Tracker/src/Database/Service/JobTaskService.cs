@@ -18,8 +18,7 @@ namespace Tracker.Database.Service
         public async Task GetAsync()
         {
             // A JSON null body leaves data null.
-            var response = await _http.GetFromJsonAsync<List<JobTask>>($"/api/JobTask");
-            data = response;
+            data = await _http.GetFromJsonAsync<List<JobTask>>($"/api/JobTask");
         }
         public async Task CreateAsync(JobTask newItem)
         {

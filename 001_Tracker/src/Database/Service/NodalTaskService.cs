@@ -19,10 +19,9 @@ public class NodalTaskService
 
     public async Task GetAsync()
     {
-        var x = await _http.GetFromJsonAsync<List<NodalTask>>("/api/NodalTask");
         // Replaces the list reference outright; anyone holding the old list keeps stale items. A
         // JSON null body would leave data null.
-        data = x;
+        data = await _http.GetFromJsonAsync<List<NodalTask>>("/api/NodalTask");
     }
 
     public async Task CreateAsync(NodalTask newItem)

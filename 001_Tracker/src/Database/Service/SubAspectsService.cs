@@ -21,8 +21,7 @@ namespace Tracker.Database.Service
         {
             // Throws on a non-success status, so data keeps its previous contents when the load
             // fails.
-            var x = await _http.GetFromJsonAsync<List<SubAspects>>("/api/SubAspects");
-            data = x;
+            data = await _http.GetFromJsonAsync<List<SubAspects>>("/api/SubAspects");
         }
 
         public async Task CreateAsync(SubAspects newItem)

@@ -20,8 +20,7 @@ namespace Tracker.Database.Service
         {
             // Paths start with a slash, so they resolve from the root of BaseAddress and any path
             // segment in it is dropped.
-            var x = await _http.GetFromJsonAsync<List<TacticalTask>>("/api/TacticalTask");
-            data = x;
+            data = await _http.GetFromJsonAsync<List<TacticalTask>>("/api/TacticalTask");
         }
 
         public async Task CreateAsync(TacticalTask newItem)

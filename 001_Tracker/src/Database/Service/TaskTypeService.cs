@@ -18,8 +18,7 @@ namespace Tracker.Database.Service
 
         public async Task GetAsync()
         {
-            var x = await _http.GetFromJsonAsync<List<TaskType>>("/api/TaskType");
-            data = x;
+            data = await _http.GetFromJsonAsync<List<TaskType>>("/api/TaskType");
         }
 
         public async Task CreateAsync(TaskType newItem)
