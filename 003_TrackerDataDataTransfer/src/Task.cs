@@ -22,11 +22,11 @@ namespace Tracker.Data.DataTransfer
         /// for calls with the same ones.
         /// </summary>
         static Dictionary<string, Type> ExtendedTypes = new Dictionary<string, Type>();
-        public object Add<T>(Dictionary<string, object> d)
+        public object Add<T>(Dictionary<string, object> fields)
         {
-            var typeKey = typeof(T).FullName + "|" + string.Join("|", d.Keys);
-            Type ExtendedType;
-            if (!ExtendedTypes.TryGetValue(typeKey, out ExtendedType))
+            var typeKey = typeof(T).FullName + "|" + string.Join("|", fields.Keys);
+            Type extendedType;
+            if (!ExtendedTypes.TryGetValue(typeKey, out extendedType))
             {
                 
                 AssemblyName assemblyName = new AssemblyName("WindowsFormsApplication3_datagrid");
@@ -36,7 +36,7 @@ namespace Tracker.Data.DataTransfer
                 // The new type derives from this object's runtime type, so its getters and setters
                 // can call the inherited Get and Set, and the copy loop finds the base properties.
                 typeBuilder.SetParent(this.GetType());
-                foreach (var item in d)
+                foreach (var item in fields)
                 {
 
                     var prop = typeBuilder.DefineProperty(item.Key, PropertyAttributes.HasDefault, typeof(T), Type.EmptyTypes);
@@ -64,11 +64,11 @@ namespace Tracker.Data.DataTransfer
                 }
                
                 
-                ExtendedType = ExtendedTypes[typeKey] = typeBuilder.CreateType();
+                extendedType = ExtendedTypes[typeKey] = typeBuilder.CreateType();
             }
 
             // Needs the parameterless constructor, which is why Task() is kept public.
-            dynamic extendedClassInstance = Activator.CreateInstance(ExtendedType);
+            dynamic extendedClassInstance = Activator.CreateInstance(extendedType);
 
             // Copies every public property value onto the new instance. A property without a
             // setter would make SetValue throw.
@@ -76,13 +76,13 @@ namespace Tracker.Data.DataTransfer
             for (int i = 0; i < propertyInfos.Length; i++)
             {
                 var pi = propertyInfos[i];
-                var toSetObject = extendedClassInstance.GetType().GetProperty(pi.Name, BindingFlags.Instance | BindingFlags.Public | BindingFlags.FlattenHierarchy);
-                toSetObject.SetValue(extendedClassInstance, pi.GetValue(this, null), null);
+                var targetProperty = extendedClassInstance.GetType().GetProperty(pi.Name, BindingFlags.Instance | BindingFlags.Public | BindingFlags.FlattenHierarchy);
+                targetProperty.SetValue(extendedClassInstance, pi.GetValue(this, null), null);
             }
             // The new instance shares this object's dictionary, so values added below show through
             // its properties.
             extendedClassInstance.dictionary = dictionary;
-            foreach (var item in d)
+            foreach (var item in fields)
             {
                 // Dictionary.Add throws on a duplicate key, so calling Add again with a name
                 // already stored here fails.
