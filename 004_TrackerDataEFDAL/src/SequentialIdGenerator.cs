@@ -44,7 +44,7 @@ namespace Tracker.Data.EFDAL
             {
                 var bytes = _lastGuid.ToByteArray();
 
-                ReorderToSqlOrder(ref bytes);
+                IncrementInSqlOrder(ref bytes);
 
                 newId = new Guid(bytes);
                 _lastGuid = newId;
@@ -59,7 +59,7 @@ namespace Tracker.Data.EFDAL
         /// </summary>
         private static readonly int[] SqlOrderMap = { 3, 2, 1, 0, 5, 4, 7, 6, 9, 8, 15, 14, 13, 12, 11, 10 };
 
-        private static void ReorderToSqlOrder(ref byte[] bytes)
+        private static void IncrementInSqlOrder(ref byte[] bytes)
         {
             foreach (int byteIndex in SqlOrderMap)
             {
@@ -67,7 +67,7 @@ namespace Tracker.Data.EFDAL
                 // result stops, so 00..FF becomes 01..00.
                 bytes[byteIndex]++;
 
-                if (bytes[byteIndex] != (byte)0)
+                if (bytes[byteIndex] != 0)
                 {
                     return;
                 }
@@ -79,13 +79,13 @@ namespace Tracker.Data.EFDAL
             int compare = 0;
             var index = SqlOrderMap.Length - 1;
             byte[] xBytes = x.ToByteArray();
-            byte[] yBtypes = y.ToByteArray();
+            byte[] yBytes = y.ToByteArray();
 
             // Compares from the last map entry backward, most significant byte first; the first
             // differing byte decides.
             while (compare == 0 && index >= 0)
             {
-                compare = xBytes[SqlOrderMap[index]].CompareTo(yBtypes[SqlOrderMap[index]]);
+                compare = xBytes[SqlOrderMap[index]].CompareTo(yBytes[SqlOrderMap[index]]);
                 index--;
             }
 
