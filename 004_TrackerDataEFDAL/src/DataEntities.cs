@@ -569,9 +569,7 @@ namespace Tracker.Data.EFDAL
 
 		private static string GetDatabaseExtendedProperty(string connectionString, string propertyName)
 		{
-			string result = string.Empty;
-			result = SelectExtendedProperty(connectionString, propertyName, string.Empty, string.Empty, string.Empty);
-			return result;
+			return SelectExtendedProperty(connectionString, propertyName, string.Empty, string.Empty, string.Empty);
 		}
 
 		private static string SelectExtendedProperty(string connectionString, string property, string user, string table, string parameter)

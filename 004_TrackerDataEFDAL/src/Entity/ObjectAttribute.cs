@@ -1325,8 +1325,7 @@ namespace Tracker.Data.EFDAL.Entity
             {
                 if (string.IsNullOrEmpty(columnName))
                     return string.Empty;
-                var result = this.GetObjectPropertyDataErrorInfo(columnName);
-                return result;
+                return this.GetObjectPropertyDataErrorInfo(columnName);
             }
         }
         //Область ICreatedAudit

@@ -98,7 +98,7 @@ namespace Tracker.Data.EFDAL.Entity
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string>(value, "Status");
 				if (e.Cancel) return;
 				this.ReportPropertyChanging("Status");
-				this._status = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<string>)(e)).Value;
+				this._status = e.Value;
 				this.ReportPropertyChanged("Status");
 			}
 		}
@@ -121,7 +121,7 @@ namespace Tracker.Data.EFDAL.Entity
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string>(value, "CreatedBy");
 				if (e.Cancel) return;
 				this.ReportPropertyChanging("CreatedBy");
-				this._createdby = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<string>)(e)).Value;
+				this._createdby = e.Value;
 				this.ReportPropertyChanged("CreatedBy");
 			}
 		}
@@ -161,7 +161,7 @@ namespace Tracker.Data.EFDAL.Entity
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<string>(value, "ModifiedBy");
 				if (e.Cancel) return;
 				this.ReportPropertyChanging("ModifiedBy");
-				this._modifiedby = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<string>)(e)).Value;
+				this._modifiedby = e.Value;
 				this.ReportPropertyChanged("ModifiedBy");
 			}
 		}
@@ -203,7 +203,7 @@ namespace Tracker.Data.EFDAL.Entity
 				global::nHydrate.EFCore.EventArgs.ChangingEventArgs<byte[]> e = new global::nHydrate.EFCore.EventArgs.ChangingEventArgs<byte[]>(value, "Timestamp");
 				if (e.Cancel) return;
 				this.ReportPropertyChanging("Timestamp");
-				this._timestamp = ((global::nHydrate.EFCore.EventArgs.ChangedEventArgs<byte[]>)(e)).Value;
+				this._timestamp = e.Value;
 				this.ReportPropertyChanged("Timestamp");
 			}
 		}
@@ -320,7 +320,7 @@ namespace Tracker.Data.EFDAL.Entity
 		{
 			get
 			{
-				return !(((global::System.Data.Entity.Core.Objects.DataClasses.EntityObject)(this)).EntityState == global::System.Data.Entity.EntityState.Detached);
+				return !(this.EntityState == global::System.Data.Entity.EntityState.Detached);
 			}
 		}
 
@@ -668,172 +668,172 @@ namespace Tracker.Data.EFDAL.Entity
 		// type and in whether a connection string is given.
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, int>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, int newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, int>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, int>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<int>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<int> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<int>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<int>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, int>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, int newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, int>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, int>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<int>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<int> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<int>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<int>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, float>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, float newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, float>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, float>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<float>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<float> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<float>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<float>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, float>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, float newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, float>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, float>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<float>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<float> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<float>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<float>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, decimal>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, decimal newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, decimal>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, decimal>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<decimal>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<decimal> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<decimal>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<decimal>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, decimal>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, decimal newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, decimal>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, decimal>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<decimal>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<decimal> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<decimal>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<decimal>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, double>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, double newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, double>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, double>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<double>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<double> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<double>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<double>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, double>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, double newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, double>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, double>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<double>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<double> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<double>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<double>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, short>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, short newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, short>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, short>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<short>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<short> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<short>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<short>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, short>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, short newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, short>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, short>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<short>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<short> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<short>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<short>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, string>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, string newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, string>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, string>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, string>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, string newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, string>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, string>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.DateTime>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.DateTime newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, DateTime>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, DateTime>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<global::System.DateTime>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<global::System.DateTime> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<DateTime>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<DateTime>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.DateTime>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.DateTime newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, DateTime>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, DateTime>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<global::System.DateTime>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<global::System.DateTime> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<DateTime>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<DateTime>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, bool newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, bool>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, bool>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<bool>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<bool> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<bool>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<bool>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, bool newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, bool>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, bool>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<bool>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<bool> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<bool>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<bool>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Guid>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Guid newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Guid>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Guid>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<global::System.Guid>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<global::System.Guid> newValue)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<Guid>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<Guid>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Guid>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Guid newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Guid>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Guid>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		public static int UpdateData(global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, global::System.Nullable<global::System.Guid>>> select, global::System.Linq.Expressions.Expression<global::System.Func<global::Tracker.Data.EFDAL.Entity.StatusDomainQuery, bool>> where, global::System.Nullable<global::System.Guid> newValue, string connectionString)
 		{
-			return (int)BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<Guid>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
+			return BusinessObjectQuery<StatusDomain, StatusDomainQuery, Nullable<Guid>>.UpdateData(select, where, newValue, "StatusDomain", GetDatabaseFieldName, true, connectionString);
 		}
 
 		// Enum member names equal the case labels below, so ToString maps each constant to its
@@ -950,11 +950,11 @@ namespace Tracker.Data.EFDAL.Entity
 		// constructor, or Activator throws.
 		public static global::Tracker.Data.EFDAL.Interfaces.Entity.Metadata.StatusDomainMetadata GetMetadata()
 		{
-			global::System.ComponentModel.DataAnnotations.MetadataTypeAttribute tt = (typeof(StatusDomain).GetCustomAttributes(typeof(global::System.ComponentModel.DataAnnotations.MetadataTypeAttribute), true).FirstOrDefault() as global::System.ComponentModel.DataAnnotations.MetadataTypeAttribute);
-			if (tt == null) return null;
-			global::System.Type metadataType = tt.MetadataClassType;
+			global::System.ComponentModel.DataAnnotations.MetadataTypeAttribute attrib = (typeof(StatusDomain).GetCustomAttributes(typeof(global::System.ComponentModel.DataAnnotations.MetadataTypeAttribute), true).FirstOrDefault() as global::System.ComponentModel.DataAnnotations.MetadataTypeAttribute);
+			if (attrib == null) return null;
+			global::System.Type metadataType = attrib.MetadataClassType;
 			if (metadataType == null) return null;
-			return (global::System.Activator.CreateInstance(metadataType) as global::Tracker.Data.EFDAL.Interfaces.IMetadata) as global::Tracker.Data.EFDAL.Interfaces.Entity.Metadata.StatusDomainMetadata;
+			return global::System.Activator.CreateInstance(metadataType) as global::Tracker.Data.EFDAL.Interfaces.Entity.Metadata.StatusDomainMetadata;
 		}
 
 		#endregion

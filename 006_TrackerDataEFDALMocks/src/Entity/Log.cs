@@ -210,9 +210,9 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 			var val = this.GetValue(field, defaultValue);
 			if (val is string)
 			{
-				int value2;
-				if (Int32.TryParse((string)val, out value2))
-					return value2;
+				int parsed;
+				if (Int32.TryParse((string)val, out parsed))
+					return parsed;
 				throw new InvalidCastException();
 			}
 			return (int)val;
@@ -234,9 +234,9 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 			var val = this.GetValue(field, defaultValue);
 			if (val is string)
 			{
-				double value2;
-				if (double.TryParse((string)val, out value2))
-					return value2;
+				double parsed;
+				if (double.TryParse((string)val, out parsed))
+					return parsed;
 				throw new InvalidCastException();
 			}
 			return Convert.ToDouble(val);
@@ -258,9 +258,9 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 			var val = this.GetValue(field, defaultValue);
 			if (val is string)
 			{
-				DateTime value2;
-				if (DateTime.TryParse((string)val, out value2))
-					return value2;
+				DateTime parsed;
+				if (DateTime.TryParse((string)val, out parsed))
+					return parsed;
 				throw new InvalidCastException();
 			}
 			return (DateTime)val;
@@ -562,13 +562,13 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 		{
 			switch (field)
 			{
-				case FieldNameConstants.Description: return (int?)6000 ?? 0;
-				case FieldNameConstants.Hours: return (int?)0 ?? 0;
-				case FieldNameConstants.ID: return (int?)0 ?? 0;
-				case FieldNameConstants.Note: return (int?)0 ?? 0;
-				case FieldNameConstants.StatusId: return (int?)0 ?? 0;
-				case FieldNameConstants.TaskId: return (int?)0 ?? 0;
-				case FieldNameConstants.UpdateTime: return (int?)0 ?? 0;
+				case FieldNameConstants.Description: return 6000;
+				case FieldNameConstants.Hours: return 0;
+				case FieldNameConstants.ID: return 0;
+				case FieldNameConstants.Note: return 0;
+				case FieldNameConstants.StatusId: return 0;
+				case FieldNameConstants.TaskId: return 0;
+				case FieldNameConstants.UpdateTime: return 0;
 				default:
 					return 0;
 			}

@@ -749,8 +749,7 @@ namespace Tracker.Data.EFDAL.Mocks.Entity
 				// A null or empty column name returns no error without consulting the per-property
 				// check.
 				if (String.IsNullOrEmpty(columnName)) return string.Empty;
-				var result = this.GetObjectPropertyDataErrorInfo(columnName);
-				return result;
+				return this.GetObjectPropertyDataErrorInfo(columnName);
 			}
 		}
 		
