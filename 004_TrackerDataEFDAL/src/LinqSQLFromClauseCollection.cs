@@ -90,7 +90,7 @@ namespace Tracker.Data.EFDAL
 			string rightTable;
 			string rightField;
 			string realTable;
-			string leftTableAlias;
+			string tableAlias;
 			string realTableAlias;
 			foreach (var clause in this)
 			{
@@ -107,24 +107,23 @@ namespace Tracker.Data.EFDAL
 					rightTable = this.GetByAlias(rightAlias).TableName;
 					rightField = parts[1];
 					//Check left side
-					realTable = string.Empty;
 					realTable = GetRealTableName(leftTable, leftField);
 					if (realTable != leftTable)
 					{
-						leftTableAlias = GetByTable(leftTable).Alias;
+						tableAlias = GetByTable(leftTable).Alias;
 						realTableAlias = GetByTable(realTable).Alias;
 						//If we have a different table then we should fix the locql and the alias
-						clause.LinkClause = clause.LinkClause.Replace("[" + leftTableAlias + "]." + leftField, "[" + realTableAlias + "]." + leftField);
+						clause.LinkClause = clause.LinkClause.Replace("[" + tableAlias + "]." + leftField, "[" + realTableAlias + "]." + leftField);
 					}
 
 					//Check right side
 					realTable = GetRealTableName(rightTable, rightField);
 					if (realTable != rightTable)
 					{
-						leftTableAlias = GetByTable(rightTable).Alias;
+						tableAlias = GetByTable(rightTable).Alias;
 						realTableAlias = GetByTable(realTable).Alias;
 						//If we have a different table then we should fix the locql and the alias
-						clause.LinkClause = clause.LinkClause.Replace("[" + leftTableAlias + "]." + rightField, "[" + realTableAlias + "]." + rightField);
+						clause.LinkClause = clause.LinkClause.Replace("[" + tableAlias + "]." + rightField, "[" + realTableAlias + "]." + rightField);
 					}
 
 				}
