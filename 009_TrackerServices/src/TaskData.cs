@@ -24,11 +24,9 @@ namespace Tracker.Services
         public List<Data.DataTransfer.StatusDomain> GetStatusDomainList()
         {
 
-            var ret = _cont.StatusDomain.OrderBy(s => s.ID)
+            return _cont.StatusDomain.OrderBy(s => s.ID)
                 .Select(Mapper.Map<Data.EFDAL.Entity.StatusDomain, Data.DataTransfer.StatusDomain>)
                 .ToList();
-
-            return ret;
 
         }
 
@@ -37,24 +35,20 @@ namespace Tracker.Services
 
             // A statusid of 0 matches every status, and an empty or null searchWord matches every
             // task; otherwise the word may appear in the task text or in any of its log texts.
-            var ret = _cont.Task.Include("Status_taskStatusDomain")
+            return _cont.Task.Include("Status_taskStatusDomain")
                 .Where(t => (t.StatusId == statusid || statusid == 0) 
                     && t.CreatedDate >= datelimit
                     && (string.IsNullOrEmpty(searchWord) || (t.Description.Contains(searchWord) || t.Task_logLogList.Any(l => l.Description.Contains(searchWord)))))
                 .ToList()
                 .Select(Mapper.Map<Data.EFDAL.Entity.Task, Tracker.Data.DataTransfer.Task>).ToList();
 
-            return ret;
-
         }
 
         public List<Data.DataTransfer.Task> GetTaskInfoList()
         {
 
-            List<Tracker.Data.DataTransfer.Task> ret = _cont.Task.Include("Status_taskStatusDomain").Include("Task_logLogList")
+            return _cont.Task.Include("Status_taskStatusDomain").Include("Task_logLogList")
                 .ToList().Select(Mapper.Map<Tracker.Data.EFDAL.Entity.Task, Data.DataTransfer.Task>).ToList();
-
-            return ret;
 
         }
 
@@ -62,30 +56,26 @@ namespace Tracker.Services
         {
             // A task with no logs has no maximum ModifiedDate, so the date-range test on updates
             // can drop it; both ranges are inclusive at each end.
-            var ret = _cont.Task.Include("Status_taskStatusDomain").Include("Task_logLogList")
-                .Where(l => l.CreatedDate.Value >= createStart && l.CreatedDate.Value <= createEnd && l.Task_logLogList.Max(lo => lo.ModifiedDate.Value) >= updateStart && l.Task_logLogList.Max(lo => lo.ModifiedDate.Value) <= updateEnd)
+            return _cont.Task.Include("Status_taskStatusDomain").Include("Task_logLogList")
+                .Where(t => t.CreatedDate.Value >= createStart && t.CreatedDate.Value <= createEnd && t.Task_logLogList.Max(lo => lo.ModifiedDate.Value) >= updateStart && t.Task_logLogList.Max(lo => lo.ModifiedDate.Value) <= updateEnd)
                 .ToList().Select(Mapper.Map<Data.EFDAL.Entity.Task, Data.DataTransfer.Task>).ToList();            
-            return ret;
 
         }
 
         public List<Data.DataTransfer.Log> GetLog(int taskid)
         {
 
-            var ret = _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
+            return _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
                 .Where(l => l.Task_logTask.ID == taskid)
                 .ToList().Select(Mapper.Map<Tracker.Data.EFDAL.Entity.Log, Data.DataTransfer.Log>).ToList();
-            return ret;
 
         }
 
         public List<Data.DataTransfer.Log> GetLogInfoList()
         {
 
-            List<Data.DataTransfer.Log> ret = _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
+            return _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
                 .ToList().Select(Mapper.Map<Data.EFDAL.Entity.Log, Data.DataTransfer.Log>).OrderBy(l => l.TaskId).ThenBy(l => l.ID).ToList();
-
-            return ret;
 
         }
 
@@ -93,13 +83,10 @@ namespace Tracker.Services
         {
             // The create range tests the owning task's date and the update range tests the log's
             // own ModifiedDate, both inclusive; an empty word keeps every row.
-            var ret = _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
+            return _cont.Log.Include("Status_logStatusDomain").Include("Task_logTask")
                 .Where(lo => lo.Task_logTask.CreatedDate.Value >= createStart && lo.Task_logTask.CreatedDate.Value <= createEnd && lo.ModifiedDate >= updateStart && lo.ModifiedDate <= updateEnd
                 && (string.IsNullOrEmpty(word) || ( lo.Description.Contains(word) || lo.Task_logTask.Description.Contains(word) )))
                 .ToList().Select(Mapper.Map<Data.EFDAL.Entity.Log, Data.DataTransfer.Log>).OrderBy(l => l.TaskId).ThenBy(l => l.ID).ToList();
-            
-
-            return ret;
 
         }
 
@@ -163,14 +150,11 @@ namespace Tracker.Services
                 // it, so the stored values stay aligned with the attribute list.
                 foreach (Data.DataTransfer.ObjectAttribute o in GetTaskField())
                 {
-
-                    var v = task.Get<dynamic>(o.AttributeName);
-
                     Data.DataTransfer.ObjectData p = new Data.DataTransfer.ObjectData()
                     {
                         Key = t.ID,
                         AttributeId = o.ID,
-                        Value = v                                        
+                        Value = task.Get<dynamic>(o.AttributeName)
                     };
 
                     UpdateTaskField(p);
@@ -199,14 +183,11 @@ namespace Tracker.Services
 
                     foreach (Data.DataTransfer.ObjectAttribute o in GetTaskField())
                     {
-
-                        var v = task.Get<dynamic>(o.AttributeName);
-
                         Data.DataTransfer.ObjectData p = new Data.DataTransfer.ObjectData()
                         {
                             Key = task.ID,
                             AttributeId = o.ID,
-                            Value = v
+                            Value = task.Get<dynamic>(o.AttributeName)
                         };
 
                         UpdateTaskField(p);
@@ -216,9 +197,7 @@ namespace Tracker.Services
                  }
              }                            
             
-            var task_ = Mapper.Map<Data.EFDAL.Entity.Task, Data.DataTransfer.Task>(t);
-
-            return task_;
+            return Mapper.Map<Data.EFDAL.Entity.Task, Data.DataTransfer.Task>(t);
         }
 
         /// <summary>
@@ -228,8 +207,8 @@ namespace Tracker.Services
         public void AddLog(int taskid, string detail, int statusid, decimal hours)
         {
 
-            var t_ = _cont.Task.Where(tt => tt.ID == taskid).FirstOrDefault();
-            t_.StatusId = statusid;
+            var task = _cont.Task.Where(t => t.ID == taskid).FirstOrDefault();
+            task.StatusId = statusid;
 
             Data.EFDAL.Entity.Log l = new Data.EFDAL.Entity.Log() { Description = detail, TaskId = taskid, StatusId = statusid, Hours = hours, UpdateTime=DateTime.Now };
             _cont.AddItem(l);
@@ -248,8 +227,8 @@ namespace Tracker.Services
             if (log != null)
             {
 
-                var tt = _cont.Task.Where(ttt => ttt.ID == log.TaskId).FirstOrDefault();
-                tt.StatusId = log.StatusId.HasValue ? log.StatusId.Value : 1;
+                var task = _cont.Task.Where(t => t.ID == log.TaskId).FirstOrDefault();
+                task.StatusId = log.StatusId.HasValue ? log.StatusId.Value : 1;
                 _cont.SaveChanges();
                 
                 if (log.ID == 0)
@@ -284,9 +263,7 @@ namespace Tracker.Services
             
             }
 
-            var log_ = Mapper.Map<Data.EFDAL.Entity.Log, Data.DataTransfer.Log>(l);
-
-            return log_;
+            return Mapper.Map<Data.EFDAL.Entity.Log, Data.DataTransfer.Log>(l);
         }
 
         public void DeleteLog(int logid)
@@ -335,11 +312,11 @@ namespace Tracker.Services
         public void UpdateTaskField(Data.DataTransfer.ObjectData f)
         {
 
-           var f_ = _cont.ObjectData.Where(o => o.Key == f.Key && o.AttributeId == f.AttributeId).FirstOrDefault();
-           if (f_ != null)
+           var entity = _cont.ObjectData.Where(o => o.Key == f.Key && o.AttributeId == f.AttributeId).FirstOrDefault();
+           if (entity != null)
            {
 
-               f_.Value = f.Value;
+               entity.Value = f.Value;
                _cont.SaveChanges();
            }
             else
@@ -359,13 +336,13 @@ namespace Tracker.Services
         public Data.DataTransfer.ObjectAttribute UpdateTaskFieldDomain(Data.DataTransfer.ObjectAttribute o)
         {
 
-            var f_ = _cont.ObjectAttribute.Where(oo => oo.ID == o.ID).FirstOrDefault();
-            if (f_ != null)
+            var entity = _cont.ObjectAttribute.Where(oo => oo.ID == o.ID).FirstOrDefault();
+            if (entity != null)
             {
 
-                f_.AttributeName = o.AttributeName;
-                f_.AttributeType = "";
-                f_.ObjectName = o.ObjectName;
+                entity.AttributeName = o.AttributeName;
+                entity.AttributeType = "";
+                entity.ObjectName = o.ObjectName;
                 _cont.SaveChanges();
             }
             else
@@ -377,10 +354,10 @@ namespace Tracker.Services
 
                 // After SaveChanges the new row holds its generated ID, so the mapped result can
                 // be used in later updates.
-                f_ = a;
+                entity = a;
             }
 
-            return Mapper.Map<Data.EFDAL.Entity.ObjectAttribute, Data.DataTransfer.ObjectAttribute>(f_);
+            return Mapper.Map<Data.EFDAL.Entity.ObjectAttribute, Data.DataTransfer.ObjectAttribute>(entity);
 
         }
 
@@ -391,11 +368,11 @@ namespace Tracker.Services
         public Data.DataTransfer.StatusDomain UpdateStatusDomain(Data.DataTransfer.StatusDomain o)
         {
 
-            var f_ = _cont.StatusDomain.Where(oo => oo.ID == o.ID).FirstOrDefault();
-            if (f_ != null)
+            var entity = _cont.StatusDomain.Where(oo => oo.ID == o.ID).FirstOrDefault();
+            if (entity != null)
             {
 
-                f_.Status = o.Status;                
+                entity.Status = o.Status;                
                 _cont.SaveChanges();
             }
             else
@@ -405,20 +382,20 @@ namespace Tracker.Services
                 _cont.AddItem(a);
                 _cont.SaveChanges();
 
-                f_ = a;
+                entity = a;
             }
 
-            return Mapper.Map<Data.EFDAL.Entity.StatusDomain, Data.DataTransfer.StatusDomain>(f_);
+            return Mapper.Map<Data.EFDAL.Entity.StatusDomain, Data.DataTransfer.StatusDomain>(entity);
 
         }
 
         public void DeleteTaskFieldDomain(Data.DataTransfer.ObjectAttribute oa)
         {
 
-            var o_ = _cont.ObjectAttribute.Where(o => o.ID == oa.ID).FirstOrDefault();            
-            if (o_ != null)
+            var entity = _cont.ObjectAttribute.Where(o => o.ID == oa.ID).FirstOrDefault();            
+            if (entity != null)
             {
-                _cont.ObjectAttribute.DeleteObject(o_);
+                _cont.ObjectAttribute.DeleteObject(entity);
                 _cont.SaveChanges();
             }
 
@@ -427,12 +404,12 @@ namespace Tracker.Services
         public void DeleteStatusDomain(Data.DataTransfer.StatusDomain sd)
         {
 
-            var o_ = _cont.StatusDomain.Where(o => o.ID == sd.ID).FirstOrDefault();
-            if (o_ != null)
+            var entity = _cont.StatusDomain.Where(o => o.ID == sd.ID).FirstOrDefault();
+            if (entity != null)
             {
                 // This removes the status row only; tasks or logs that point to it are not changed
                 // here.
-                _cont.StatusDomain.DeleteObject(o_);
+                _cont.StatusDomain.DeleteObject(entity);
                 _cont.SaveChanges();
             }
 
