@@ -20,7 +20,7 @@ Public Class TrackerForm
     Public Event InitializeDetailSearchView As EventHandler Implements ITrackerView.InitializeDetailSearchView
     Public Event FilesLinkClicked As EventHandler(Of String) Implements ITrackerView.FilesLinkClicked
 
-    Private _detailsearchView As List(Of Object)
+    Private _detailSearchView As List(Of Object)
     Private _taskSearchView As List(Of Object)
     Private _reportSource As List(Of ReportDataSummary)
     ' The lists the presenter handed over; new rows are added through them, so that their
@@ -152,12 +152,12 @@ Public Class TrackerForm
         End Set
     End Property
 
-    Public Property DetailsearchView As List(Of Object) Implements ITrackerView.DetailsearchView
+    Public Property DetailSearchView As List(Of Object) Implements ITrackerView.DetailSearchView
         Get
-            Return _detailsearchView
+            Return _detailSearchView
         End Get
         Set(value As List(Of Object))
-            _detailsearchView = value
+            _detailSearchView = value
             gridDetailSearch.DataSource = value
         End Set
     End Property
@@ -271,8 +271,8 @@ Public Class TrackerForm
     End Sub
 
     Private Shared Sub HideColumns(grid As DataGridView, ParamArray names() As String)
-        For Each column In names
-            If grid.Columns.Contains(column) Then grid.Columns(column).Visible = False
+        For Each columnName In names
+            If grid.Columns.Contains(columnName) Then grid.Columns(columnName).Visible = False
         Next
     End Sub
 

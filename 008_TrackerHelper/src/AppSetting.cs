@@ -43,7 +43,7 @@ namespace Tracker.Helper
             configuration.Save(ConfigurationSaveMode.Modified);
         }
 
-        public void SaveSaveAppSetting(string key, string val)
+        public void SaveAppSetting(string key, string val)
         {
             Configuration configuration = ConfigurationManager.OpenExeConfiguration(FilePath);
 
@@ -53,7 +53,7 @@ namespace Tracker.Helper
             configuration.Save(ConfigurationSaveMode.Modified);
         }
 
-        public string GetAppsetting(string key)
+        public string GetAppSetting(string key)
         {
             // Reads the running program's own loaded configuration, not the file at FilePath, so
             // values saved above may not appear here.

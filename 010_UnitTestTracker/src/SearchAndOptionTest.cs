@@ -81,7 +81,7 @@ namespace UnitTestTracker
 
             view.InitializeDetailSearchView += Raise.Event();
 
-            var rows = view.DetailsearchView;
+            var rows = view.DetailSearchView;
             rows.Select(r => (int?)P(r, "TaskId")).Should().Equal(second.ID, first.ID, first.ID);
             rows.Select(r => P(r, "TaskDescription")).Should().Equal(second.Description, first.Description, first.Description);
             rows.Select(r => P(r, "Status")).Should().Equal("created", "in progress", "created");
@@ -89,7 +89,7 @@ namespace UnitTestTracker
 
             view.DetailUpdateTimeEnd = DateTime.Now.AddDays(-1);
             view.InitializeDetailSearchView += Raise.Event();
-            view.DetailsearchView.Should().BeEmpty();
+            view.DetailSearchView.Should().BeEmpty();
         }
 
         [TestMethod]
@@ -223,9 +223,9 @@ namespace UnitTestTracker
 
             view.InitializeDetailSearchView += Raise.Event();
 
-            view.DetailsearchView.Select(r => (int)P(r, "LogId")).Should().Equal(12, 11, 13, 10);
-            P(view.DetailsearchView[2], "TaskDescription").Should().Be(string.Empty);
-            P(view.DetailsearchView[2], "Status").Should().Be(string.Empty);
+            view.DetailSearchView.Select(r => (int)P(r, "LogId")).Should().Equal(12, 11, 13, 10);
+            P(view.DetailSearchView[2], "TaskDescription").Should().Be(string.Empty);
+            P(view.DetailSearchView[2], "Status").Should().Be(string.Empty);
         }
     }
 }

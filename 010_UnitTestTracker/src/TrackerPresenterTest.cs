@@ -248,7 +248,7 @@ namespace UnitTestTracker
             var opened = Path.GetTempFileName();
             Environment.SetEnvironmentVariable("EXPLORER_LOG", opened);
             var task = NewTask(Unique("folder "));
-            var folder = new AppSetting().GetAppsetting("FileRootPath") + @"\" + task.Description;
+            var folder = new AppSetting().GetAppSetting("FileRootPath") + @"\" + task.Description;
             var view = StartView();
 
             view.InitializeLogView += Raise.Event<EventHandler<Task>>(view, task);

@@ -12,12 +12,12 @@ namespace Tracker.Presenters
         private ITaskData _td;
         private IOptionView _ov;
 
-        public OptionPresenter(ITaskData td, IOptionView v)
+        public OptionPresenter(ITaskData td, IOptionView view)
         {
             _td = td;
-            _ov = v;
+            _ov = view;
             // Subscriptions keep this presenter alive as long as the view, and are never removed.
-            _ov.RefreshTaskFieldsEvent += RefreshTasksfield;
+            _ov.RefreshTaskFieldsEvent += RefreshTaskFields;
             _ov.DeleteTaskFieldDomainEvent += DeleteTaskFieldDomain;
             _ov.RefreshRootPathEvent += RefreshRootPath;
             _ov.ChangeRootPathEvent += ChangeRootPath;
@@ -41,11 +41,11 @@ namespace Tracker.Presenters
             // The list is built over the data layer's returned list, so rows added or removed in
             // the grid change that list; only updates and deletes are sent back to the data layer
             // explicitly.
-            BindingList<StatusDomain> bs=new BindingList<StatusDomain>(_td.GetStatusDomainList());
+            BindingList<StatusDomain> statusList=new BindingList<StatusDomain>(_td.GetStatusDomainList());
             // BindingList needs AddingNew to supply a row when the grid adds one; without it, the
             // default constructor is used and no defaults are set.
-            bs.AddingNew += AddNewStatusDomain;
-            _ov.StatusDomainView = bs;
+            statusList.AddingNew += AddNewStatusDomain;
+            _ov.StatusDomainView = statusList;
         }
 
         private void AddNewStatusDomain(object sender, AddingNewEventArgs e)
@@ -64,12 +64,12 @@ namespace Tracker.Presenters
         {
             // appSetting is never set by this class and must be assigned before the view raises
             // this event, or the call throws NullReferenceException.
-            appSetting.SaveSaveAppSetting("FileRootPath", _ov.RootPath);
+            appSetting.SaveAppSetting("FileRootPath", _ov.RootPath);
         }
 
         private void RefreshRootPath(object sender, EventArgs e)
         {
-            _ov.RootPath = appSetting.GetAppsetting("FileRootPath");
+            _ov.RootPath = appSetting.GetAppSetting("FileRootPath");
         }
 
 
@@ -83,11 +83,11 @@ namespace Tracker.Presenters
             get { return _ov; }
         }
 
-        public void RefreshTasksfield(object sender, EventArgs e)
+        public void RefreshTaskFields(object sender, EventArgs e)
         {
-            BindingList<ObjectAttribute> bs=new BindingList<ObjectAttribute>(_td.GetTaskField());
-            bs.AddingNew += AddNewTaskField;
-            _ov.TaskFieldView = bs;
+            BindingList<ObjectAttribute> fieldList=new BindingList<ObjectAttribute>(_td.GetTaskField());
+            fieldList.AddingNew += AddNewTaskField;
+            _ov.TaskFieldView = fieldList;
         }
 
         private void AddNewTaskField(object sender, AddingNewEventArgs e)

@@ -21,7 +21,7 @@ namespace Tracker.Presenters
         /// <summary>
         /// The root path is read once, when the presenter is created.
         /// </summary>
-        private string _rootPath = new AppSetting().GetAppsetting("FileRootPath");
+        private string _rootPath = new AppSetting().GetAppSetting("FileRootPath");
 
         public TrackerPresenter(ITaskData td, ITrackerView tv)
         {
@@ -144,7 +144,7 @@ namespace Tracker.Presenters
             var logInfos = _td.GetLogInfoList(_tv.DetailCreateTimeStart, _tv.DetailCreateTimeEnd, _tv.DetailUpdateTimeStart, _tv.DetailUpdateTimeEnd, _tv.DetailSearchWord);
             // A log whose task or status is not loaded shows empty text for that column. Newest
             // tasks come first, then newest logs within each task.
-            _tv.DetailsearchView = logInfos.Select(l1 => new { TaskId = l1.TaskId, TaskDescription = l1.Task_logTask == null ? string.Empty : l1.Task_logTask.Description, LogId = l1.ID, Description = l1.Description, Status = l1.Status_logStatusDomain == null ? string.Empty : l1.Status_logStatusDomain.Status, Hours = l1.Hours, ModifiedDate = l1.ModifiedDate }).OrderByDescending(l => l.TaskId).ThenByDescending(l => l.LogId).ToList<object>();
+            _tv.DetailSearchView = logInfos.Select(l1 => new { TaskId = l1.TaskId, TaskDescription = l1.Task_logTask == null ? string.Empty : l1.Task_logTask.Description, LogId = l1.ID, Description = l1.Description, Status = l1.Status_logStatusDomain == null ? string.Empty : l1.Status_logStatusDomain.Status, Hours = l1.Hours, ModifiedDate = l1.ModifiedDate }).OrderByDescending(l => l.TaskId).ThenByDescending(l => l.LogId).ToList<object>();
         }
 
         public void InitializeSummarySearchView()
@@ -157,8 +157,8 @@ namespace Tracker.Presenters
                 var hours = t.Task_logLogList.Count < 1 ? 0 : t.Task_logLogList.Sum(l => l.Hours);
                 // A task with no logs shows an end date 100 years before today. This keeps the
                 // column filled without calling Max on an empty list, which would throw.
-                var processTime = t.Task_logLogList.Count < 1 ? DateTime.Now.AddYears(-100).ToShortDateString() : t.Task_logLogList.Max(l => l.ModifiedDate).Value.ToShortDateString();
-                return new { ID = t.ID, Description = t.Description, Status = t.Status_taskStatusDomain.Status, Hours = hours, StartDate = t.CreatedDate, EndDate = processTime };
+                var endDate = t.Task_logLogList.Count < 1 ? DateTime.Now.AddYears(-100).ToShortDateString() : t.Task_logLogList.Max(l => l.ModifiedDate).Value.ToShortDateString();
+                return new { ID = t.ID, Description = t.Description, Status = t.Status_taskStatusDomain.Status, Hours = hours, StartDate = t.CreatedDate, EndDate = endDate };
             }).OrderBy(t => t.ID).ToList<object>();
         }
 
@@ -170,8 +170,8 @@ namespace Tracker.Presenters
                  var hours = t.Task_logLogList.Count < 1 ? 0 : t.Task_logLogList.Sum(l => l.Hours);
                  // This uses the same 100-years-back value as the summary search, but as a
                  // DateTime, because the report field is typed and not a string.
-                 var processTime = t.Task_logLogList.Count < 1 ? DateTime.Now.AddYears(-100) : t.Task_logLogList.Max(l => l.ModifiedDate).Value;
-                 return new ReportDataSummary { ID = t.ID, Description = t.Description, Status = t.Status_taskStatusDomain.Status, Hours = hours.Value, StartDate = t.CreatedDate.Value, EndDate = processTime }; 
+                 var endDate = t.Task_logLogList.Count < 1 ? DateTime.Now.AddYears(-100) : t.Task_logLogList.Max(l => l.ModifiedDate).Value;
+                 return new ReportDataSummary { ID = t.ID, Description = t.Description, Status = t.Status_taskStatusDomain.Status, Hours = hours.Value, StartDate = t.CreatedDate.Value, EndDate = endDate }; 
             }
             ).OrderBy(t => t.ID).ToList();
             // The report definition is loaded from the current working directory, not the
@@ -184,9 +184,9 @@ namespace Tracker.Presenters
 
         public void InitializeTaskView()
         {
-            var userFilter = _tv.FilterStatus;
+            var statusFilter = _tv.FilterStatus;
             var datelimit = GetDatelimit(_tv.FilterTime);
-            var tasks = _td.GetTasks(datelimit, userFilter, _tv.InputSearchWord);
+            var tasks = _td.GetTasks(datelimit, statusFilter, _tv.InputSearchWord);
             var fields = _td.GetTaskField();
             var taskView = new BindingList<object>(tasks.Select(t =>
             {
@@ -220,7 +220,7 @@ namespace Tracker.Presenters
             }
             else
             {
-                var logView = new BindingList<Log>(_td.GetLog(t.ID).OrderBy(ddd => ddd.ID).ToList());
+                var logView = new BindingList<Log>(_td.GetLog(t.ID).OrderBy(l => l.ID).ToList());
                 logView.AddingNew += AddNewLog;
                 _tv.LogInputView = logView;
                 var taskdes = t == null? "not existing": t.Description;
@@ -280,9 +280,9 @@ namespace Tracker.Presenters
             _tv.FilterStatusSource = statusList.OrderBy(s => s.ID).ToList();
         }
 
-        public DateTime GetDatelimit(string date)
+        public DateTime GetDatelimit(string filterTime)
         {
-            switch (date)
+            switch (filterTime)
             {
                 case "All":
                 {

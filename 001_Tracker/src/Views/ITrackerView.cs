@@ -45,7 +45,7 @@ namespace Tracker.Views
         /// Search results are untyped object lists, so the displayed row type is left to whoever
         /// fills them.
         /// </summary>
-        List<object> DetailsearchView { get; set; }
+        List<object> DetailSearchView { get; set; }
 
         DateTime SummaryCreateTimeEnd { get; set; }
         DateTime SummaryCreateTimeStart { get; set; }
