@@ -16,7 +16,7 @@ public class BoardJobs : Board
     static string Name(int n) => "Название задачи номер " + n;
     static readonly string Descript = new string('о', 120);
 
-    [TestMethod] // B1
+    [TestMethod]
     public async Task BoardListsJobTasksWithProgress()
     {
         var t = await Tree();
@@ -25,7 +25,7 @@ public class BoardJobs : Board
         StringAssert.Contains(cut.Markup, "37.5%");
     }
 
-    [TestMethod] // B2, and the nodal progress average
+    [TestMethod] // Also the nodal progress average
     public async Task ChipsSwitchLevels()
     {
         var t = await Tree();
@@ -40,7 +40,7 @@ public class BoardJobs : Board
         Assert.IsFalse(cut.Markup.Contains("Узел продаж"));
     }
 
-    [TestMethod] // B3
+    [TestMethod]
     public async Task FilterBarNarrowsTheLevel()
     {
         var t = await Tree();
@@ -76,7 +76,7 @@ public class BoardJobs : Board
         cut.FindComponents<MudSelect<FilterBarItemModel>>().First(f => f.Instance.Label == label)
             .FindComponents<MudSelectItem<FilterBarItemModel>>().Select(i => i.Instance.Value!.Name).ToArray();
 
-    [TestMethod] // B4
+    [TestMethod]
     public async Task RefreshReloads()
     {
         var t = await Tree();
@@ -88,7 +88,7 @@ public class BoardJobs : Board
         cut.WaitForAssertion(() => StringAssert.Contains(cut.Markup, "Новая работа"));
     }
 
-    [TestMethod] // B5-B7: the board reloads when the add dialog closes
+    [TestMethod] // The board reloads when an add dialog closes
     public async Task BoardReloadsAfterAddDialog()
     {
         var t = await Tree();
@@ -101,7 +101,7 @@ public class BoardJobs : Board
         cut.WaitForAssertion(() => StringAssert.Contains(cut.Markup, "Добавленная работа"));
     }
 
-    [TestMethod] // B5, and the goal code: the first free digit of the sub-aspect
+    [TestMethod] // Also the goal code: the first free digit of the sub-aspect
     public async Task AddTacticalGoal()
     {
         var t = await Tree();
@@ -132,7 +132,7 @@ public class BoardJobs : Board
         Assert.AreEqual(10, (await List<TacticalTask>("TacticalTask")).Count(x => x.SubAspect == full));
     }
 
-    [TestMethod] // B6, and the nodal code: goal code plus the first free digit
+    [TestMethod] // Also the nodal code: goal code plus the first free digit
     public async Task AddNodalTask()
     {
         var t = await Tree();
@@ -152,7 +152,7 @@ public class BoardJobs : Board
         Assert.AreEqual(t.goal, nodal.TacticalTask);
     }
 
-    [TestMethod] // B7, and the job code: nodal code plus a two-digit serial
+    [TestMethod] // Also the job code: nodal code plus a two-digit serial
     public async Task AddJobTask()
     {
         var t = await Tree();

@@ -12,7 +12,7 @@ public class BoardRows : Board
     bool Disabled(IRenderedComponent<MainLayout> cut, string text) =>
         cut.FindAll("button").First(b => b.TextContent.Contains(text)).HasAttribute("disabled");
 
-    [TestMethod] // B8, and the goal's child count
+    [TestMethod] // Also the goal's child count
     public async Task DeleteTacticalGoalOnlyWithoutNodalTasks()
     {
         var t = await Tree();
@@ -32,7 +32,7 @@ public class BoardRows : Board
         Assert.AreEqual("Цель продаж", (await List<TacticalTask>("TacticalTask")).Single().Name);
     }
 
-    [TestMethod] // B9, and the nodal task's child count
+    [TestMethod] // Also the nodal task's child count
     public async Task DeleteNodalTaskOnlyWithoutJobTasks()
     {
         var t = await Tree();
@@ -53,7 +53,7 @@ public class BoardRows : Board
         Assert.AreEqual("Узел продаж", (await List<NodalTask>("NodalTask")).Single().Name);
     }
 
-    [TestMethod] // B10, and the progress limits
+    [TestMethod] // Also the progress limits
     public async Task AddProgressToJobTask()
     {
         var t = await Tree();
@@ -83,7 +83,7 @@ public class BoardRows : Board
         Assert.AreEqual((id, emp, 25), (comment.JobTaskID, comment.EmployeeID, comment.EmployeeProgress));
     }
 
-    [TestMethod] // B11, and the comment/employee join
+    [TestMethod] // Also the comment/employee join
     public async Task HistoryListsCommentsWithEmployees()
     {
         var t = await Tree();
@@ -99,7 +99,7 @@ public class BoardRows : Board
         Assert.IsFalse(cut.Markup.Contains("Без работника"));
     }
 
-    [TestMethod] // B12
+    [TestMethod]
     public async Task DeleteJobTaskOnSecondClick()
     {
         var t = await Tree();
@@ -115,7 +115,7 @@ public class BoardRows : Board
         Assert.AreEqual(0, (await List<JobTask>("JobTask")).Count);
     }
 
-    [TestMethod] // B13
+    [TestMethod]
     public void ExitIconLeadsToStartPage()
     {
         var cut = RenderBoard("Рабочие задачи");

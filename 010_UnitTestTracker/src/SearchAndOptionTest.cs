@@ -16,7 +16,7 @@ using Tracker.Views;
 namespace UnitTestTracker
 {
     /// <summary>
-    /// T7-T10: the detail search, the summary search, the summary report and the options window,
+    /// The detail search, the summary search, the summary report and the options window,
     /// through TrackerPresenter and OptionPresenter with the real TaskData on the test database,
     /// then the rules they rest on with substituted data.
     /// </summary>

@@ -61,7 +61,7 @@ namespace UnitTestTracker
 
         }
 
-        // T1-T6 run through TrackerPresenter with the real TaskData on the test database.
+        // The main window's jobs run through TrackerPresenter with the real TaskData on the test database.
         private static ITaskData Data
         {
             get { return CastleWindsor.Resolve<ITaskData>(); }
