@@ -103,14 +103,14 @@ namespace Tracker.Data.Install
                     // In the underscore form the version is taken from the second-to-last dot
                     // segment, or from the whole name if there is no dot. Example: "1_2_3_4_5.sql"
                     // splits into "1_2_3_4_5" and "sql", giving 1.2.3.4.5.
-                    string[] filenameSeperators = fileName.Split('.');
-                    if (filenameSeperators.Length >= 1)
+                    string[] fileNameParts = fileName.Split('.');
+                    if (fileNameParts.Length >= 1)
                     {
                         string[] versionSplit = null;
-                        if (filenameSeperators.Length == 1)
-                            versionSplit = filenameSeperators[0].Split('_');
+                        if (fileNameParts.Length == 1)
+                            versionSplit = fileNameParts[0].Split('_');
                         else
-                            versionSplit = filenameSeperators[filenameSeperators.Length - 2].Split('_');
+                            versionSplit = fileNameParts[fileNameParts.Length - 2].Split('_');
 
                         if (versionSplit.Length >= 5)
                         {
@@ -243,11 +243,11 @@ namespace Tracker.Data.Install
 			return this.ToString(".").GetHashCode();
 		}		
 
-		public string ToString(string seperationChars)
+		public string ToString(string separator)
 		{
-			var name = Major + seperationChars + Minor + seperationChars + Revision + seperationChars + Build;
+			var name = Major + separator + Minor + separator + Revision + separator + Build;
 			if (Generated != 0)
-				name += seperationChars + Generated;
+				name += separator + Generated;
 			return name;
 		}
 
